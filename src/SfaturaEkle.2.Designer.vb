@@ -1,0 +1,56 @@
+Partial Class SfaturaEkle
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents dg1 As System.Windows.Forms.DataGridView
+    Friend WithEvents EKLE As System.Windows.Forms.Button
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents HStokKodu As System.Windows.Forms.TextBox
+    Friend WithEvents HStokAdı As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents HKdvOranı As System.Windows.Forms.TextBox
+    Friend WithEvents HBirim As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents HMiktar As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents HFiyat As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents HTutar As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents BBelgeNo As System.Windows.Forms.TextBox
+    Friend WithEvents BAçıklama As System.Windows.Forms.TextBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents BGün As System.Windows.Forms.TextBox
+    Friend WithEvents BAy As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents BToplam As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents BKDV As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents BYekün As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents BAçıklama1 As System.Windows.Forms.TextBox
+    Friend WithEvents BAçıklama2 As System.Windows.Forms.TextBox
+    Friend WithEvents HStokKodu_Bul As System.Windows.Forms.Button
+    Friend WithEvents AnamenüToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BVergiNumarası As System.Windows.Forms.TextBox
+    Friend WithEvents BVergiDairesi As System.Windows.Forms.TextBox
+    Friend WithEvents Bİl As System.Windows.Forms.TextBox
+    Friend WithEvents Bİlçe As System.Windows.Forms.TextBox
+    Friend WithEvents KAYDET As System.Windows.Forms.Button
+    Friend WithEvents İPTALET As System.Windows.Forms.Button
+    Friend WithEvents KAPAT As System.Windows.Forms.Button
+    Friend WithEvents ÖNİZLEME As System.Windows.Forms.Button
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents BYıl As System.Windows.Forms.TextBox
+    Friend WithEvents yyekün As System.Windows.Forms.TextBox
+    Friend WithEvents BSaat As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents SatırSayısı As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents BNetToplam As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Bİskonto As System.Windows.Forms.TextBox
+End Class
