@@ -1,0 +1,55 @@
+Imports System.Data.OleDb
+''' <summary>
+''' Price check: shows a stock's name, unit and five prices, found by code or barcode, or picked in
+''' FStokWİn.
+''' </summary>
+Public Class FiyatGör
+
+    Private Sub Barkodu_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Barkodu.KeyDown
+        If e.KeyValue = Keys.F1 Then
+            FStokWİn.İşlem.Text = "FIYATGOR"
+            FStokWİn.ShowDialog()
+        End If
+
+        If e.KeyValue = 13 Then
+            ' The same lookup as SfaturaEkle's stock code: one value matches the code or the
+            ' barcode, and the columns are read by position.
+            Dim baglanti As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+            Dim komut As New OleDbDataAdapter("select * from STOK where StokKodu=? or BarKodu=?  ", baglanti)
+            komut.SelectCommand.Parameters.AddWithValue("?", Barkodu.Text)
+            komut.SelectCommand.Parameters.AddWithValue("?", Barkodu.Text)
+            baglanti.Open()
+            Dim tablom As New DataTable
+            komut.Fill(tablom)
+            baglanti.Close()
+            If tablom.Rows.Count = 0 Then
+                MsgBox(Barkodu.Text & " Kodlu stok kartı bulunamadı.")
+                bstokkodu.Text = ""
+                bstokadı.Text = ""
+                bbirim.Text = ""
+                BFiyat1.Text = ""
+                BFiyat2.Text = ""
+                BFiyat3.Text = ""
+                BFiyat4.Text = ""
+                BFiyat5.Text = ""
+                Barkodu.SelectAll()
+                Exit Sub
+            End If
+
+            bstokkodu.Text = tablom.Rows(0).ItemArray(0).ToString
+            bstokadı.Text = tablom.Rows(0).ItemArray(3).ToString
+            bbirim.Text = tablom.Rows(0).ItemArray(4).ToString
+            BFiyat1.Text = tablom.Rows(0).ItemArray(7).ToString
+            BFiyat2.Text = tablom.Rows(0).ItemArray(8).ToString
+            BFiyat3.Text = tablom.Rows(0).ItemArray(9).ToString
+            BFiyat4.Text = tablom.Rows(0).ItemArray(10).ToString
+            BFiyat5.Text = tablom.Rows(0).ItemArray(12).ToString
+            Barkodu.SelectAll()
+        End If
+    End Sub
+
+    Private Sub KAPAT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KAPAT.Click
+        Me.Close()
+    End Sub
+
+End Class
