@@ -28,4 +28,34 @@ Public Class GirişTestleri
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Giriş_her_ekranı_açar()
+        Ekran.Çalıştır(
+            Sub(ekran)
+                Dim giriş = Ekran.Formlar.Giriş
+                giriş.Show()
+                giriş.user.Text = "ahmet"
+                Dim açılan As New List(Of String)
+                For i As Integer = 1 To 3
+                    ekran.Pencere(Sub(f)
+                                      açılan.Add(f.GetType().Name)
+                                      f.Close()
+                                  End Sub)
+                Next
+                giriş.FaturaNoDuzeltme.PerformClick()
+                giriş.Parametreler.PerformClick()
+                giriş.FiyatSorgu.PerformClick()
+                Assert.Equal({"FaturaNoDeg", "Firma_Parametreleri", "FiyatGör"}, açılan)
+                Assert.Equal("SFATURA", Ekran.Formlar.FaturaNoDeg.İşlemTipi.Text)
+                Assert.True(giriş.Visible)
+
+                giriş.Guncelleme.PerformClick()
+                Assert.True(Ekran.Formlar.Guncelle.Visible)
+                Assert.False(giriş.Visible)
+                Ekran.Formlar.Guncelle.KAPAT.PerformClick()
+                Assert.True(giriş.Visible)
+                Assert.Empty(ekran.Mesajlar)
+            End Sub)
+    End Sub
+
 End Class
