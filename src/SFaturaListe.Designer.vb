@@ -38,6 +38,7 @@ Partial Class SFaturaListe
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Tümü = New System.Windows.Forms.Button()
+        Me.YAZDIR = New System.Windows.Forms.Button()
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -200,6 +201,17 @@ Partial Class SFaturaListe
         Me.Tümü.Text = "TÜMÜ"
         Me.Tümü.UseVisualStyleBackColor = False
         '
+        'YAZDIR
+        '
+        Me.YAZDIR.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.YAZDIR.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.YAZDIR.Location = New System.Drawing.Point(181, 0)
+        Me.YAZDIR.Name = "YAZDIR"
+        Me.YAZDIR.Size = New System.Drawing.Size(55, 21)
+        Me.YAZDIR.TabIndex = 110
+        Me.YAZDIR.Text = "YAZ"
+        Me.YAZDIR.UseVisualStyleBackColor = False
+        '
         'Column1
         '
         Me.Column1.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
@@ -255,6 +267,7 @@ Partial Class SFaturaListe
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(240, 315)
         Me.ControlBox = False
+        Me.Controls.Add(Me.YAZDIR)
         Me.Controls.Add(Me.Tümü)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Panel1)
@@ -290,6 +303,7 @@ Partial Class SFaturaListe
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Tümü As System.Windows.Forms.Button
+    Friend WithEvents YAZDIR As System.Windows.Forms.Button
     Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column4 As System.Windows.Forms.DataGridViewTextBoxColumn

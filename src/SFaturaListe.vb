@@ -232,7 +232,7 @@ Public Class SFaturaListe
     End Sub
 
 
-    Private Sub YAZDIR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub YAZDIR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YAZDIR.Click
         PrintPreviewDialog1.Document = PrintDocument1
         PrintPreviewDialog1.ShowDialog()
     End Sub

@@ -200,7 +200,7 @@ Partial Public Class SfaturaDegistir
     End Sub
 
 
-    Private Sub Anamenü_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Anamenü_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles İPTALET.Click
 
 
         ' Cancelling needs two Yes answers in a row; any other answer leaves the invoice
@@ -228,6 +228,8 @@ Partial Public Class SfaturaDegistir
         komut1.Parameters.AddWithValue("?", BBelgeNo.Text)
         komut1.ExecuteNonQuery()
         conn.Close()
+        ' The list is closed and opened again, so that it loads without the cancelled invoice.
+        SFaturaListe.Close()
         SFaturaListe.Show()
         Me.Close()
     End Sub
@@ -280,11 +282,51 @@ Partial Public Class SfaturaDegistir
 
     End Sub
 
-    Private Sub ÖNİZLEME_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ÖNİZLEME_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÖNİZLEME.Click
         PrintPreviewDialog1.Document = PrintDocument1
         PrintPreviewDialog1.ShowDialog()
 
 
+    End Sub
+
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        FaturaSayfası.Çiz(Me, e)
+    End Sub
+
+    ''' <summary>
+    ''' The form has no border, so KAPAT leads back to the list, which was only hidden.
+    ''' </summary>
+    Private Sub KAPAT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KAPAT.Click
+        SFaturaListe.Show()
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Stores the header boxes that Sfatura_Load filled back into the invoice's SFATURAB row, then
+    ''' closes as KAPAT does.
+    ''' </summary>
+    Private Sub KAYDET_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KAYDET.Click
+        Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        Dim komut As New System.Data.OleDb.OleDbCommand
+        conn.Open()
+        komut.Connection = conn
+        komut.CommandText = "UPDATE SFATURAB SET [BAçıklama]=?, [BCariKodu]=?, [BÜnvan]=?, [BAy]=?, [BGün]=?, [BToplam]=?, [BKDV]=?, [BYekün]=?, [BAçıklama1]=?, [BAçıklama2]=?, [Bİskonto]=?, [BNetToplam]=? where BBelgeNo=?"
+        komut.Parameters.AddWithValue("?", BAçıklama.Text)
+        komut.Parameters.AddWithValue("?", BCariKodu.Text)
+        komut.Parameters.AddWithValue("?", BÜnvan1.Text)
+        komut.Parameters.AddWithValue("?", BAy.Text)
+        komut.Parameters.AddWithValue("?", BGün.Text)
+        komut.Parameters.AddWithValue("?", BToplam.Text)
+        komut.Parameters.AddWithValue("?", BKDV.Text)
+        komut.Parameters.AddWithValue("?", BYekün.Text)
+        komut.Parameters.AddWithValue("?", BAçıklama1.Text)
+        komut.Parameters.AddWithValue("?", BAçıklama2.Text)
+        komut.Parameters.AddWithValue("?", Bİskonto.Text)
+        komut.Parameters.AddWithValue("?", BNetToplam.Text)
+        komut.Parameters.AddWithValue("?", BBelgeNo.Text)
+        komut.ExecuteNonQuery()
+        conn.Close()
+        KAPAT_Click(sender, e)
     End Sub
 
 End Class

@@ -478,5 +478,79 @@ Partial Public Class SfaturaEkle
         End If
     End Sub
 
+    ''' <summary>
+    ''' Saves the invoice: the header into SFATURAB, what the customer owes into FIS_CARI and one stock
+    ''' movement for each line into FIS_STOK. It then leaves as KAPAT does for a saved invoice.
+    ''' </summary>
+    Private Sub KAYDET_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KAYDET.Click
+        If BCariKodu.Text = "" Then
+            MsgBox("Cari Kodu Seçiniz.")
+            BCariKodu.Select()
+            Exit Sub
+        End If
+        If dg1.Rows.Count = 0 Then
+            MsgBox("satır boş")
+            HStokKodu.Select()
+            Exit Sub
+        End If
+
+        Dim tarih As String = BGün.Text & "." & BAy.Text & "." & BYıl.Text
+        Dim baglanti As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        Dim komut As New OleDbCommand
+        baglanti.Open()
+        komut.Connection = baglanti
+        komut.CommandText = "insert into SFATURAB ([BBelgeNo], [BTarih], [BAçıklama], [BCariKodu], [BÜnvan], [BAy], [BGün], [BToplam], [BKDV], [BYekün], [BAçıklama1], [BAçıklama2], [Bİskonto], [BNetToplam]) VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
+        komut.Parameters.AddWithValue("?", BBelgeNo.Text)
+        komut.Parameters.AddWithValue("?", tarih)
+        komut.Parameters.AddWithValue("?", BAçıklama.Text)
+        komut.Parameters.AddWithValue("?", BCariKodu.Text)
+        komut.Parameters.AddWithValue("?", BÜnvan1.Text)
+        komut.Parameters.AddWithValue("?", BAy.Text)
+        komut.Parameters.AddWithValue("?", BGün.Text)
+        komut.Parameters.AddWithValue("?", BToplam.Text)
+        komut.Parameters.AddWithValue("?", BKDV.Text)
+        komut.Parameters.AddWithValue("?", BYekün.Text)
+        komut.Parameters.AddWithValue("?", BAçıklama1.Text)
+        komut.Parameters.AddWithValue("?", BAçıklama2.Text)
+        ' The discount boxes stay empty until a discount is entered; they are saved as 0.
+        komut.Parameters.AddWithValue("?", If(Bİskonto.Text = "", "0", Bİskonto.Text))
+        komut.Parameters.AddWithValue("?", If(BNetToplam.Text = "", "0", BNetToplam.Text))
+        komut.ExecuteNonQuery()
+        komut.Parameters.Clear()
+
+        ' The customer owes the grand total. isim1 is the name that FaturaNoDeg puts back into
+        ' the description when the number changes.
+        komut.CommandText = "insert into FIS_CARI ([CariKodu], [Tarih], [BelgeNo], [BelgeTürü], [Açıklama], [isim1], [Borç]) VALUES (?,?,?,'SFATURA',?,?,?)"
+        komut.Parameters.AddWithValue("?", BCariKodu.Text)
+        komut.Parameters.AddWithValue("?", tarih)
+        komut.Parameters.AddWithValue("?", BBelgeNo.Text)
+        komut.Parameters.AddWithValue("?", "S.Ft. " & BBelgeNo.Text & " - " & BÜnvan1.Text)
+        komut.Parameters.AddWithValue("?", BÜnvan1.Text)
+        komut.Parameters.AddWithValue("?", BYekün.Text)
+        komut.ExecuteNonQuery()
+        komut.Parameters.Clear()
+
+        ' Each line leaves the stock: its quantity goes out, and its amount is credited.
+        komut.CommandText = "insert into FIS_STOK ([StokKodu], [Tarih], [Açıklama], [Çıkan], [Alacak], [BelgeNo], [BelgeTürü], [CariKodu]) select HStokKodu, ?, ?, HMiktar, HTutar, HBelgeNo, 'SFATURA', ? from SFATURAH where HBelgeNo=?"
+        komut.Parameters.AddWithValue("?", tarih)
+        komut.Parameters.AddWithValue("?", "S.Ft. " & BBelgeNo.Text & " - " & BCariKodu.Text)
+        komut.Parameters.AddWithValue("?", BCariKodu.Text)
+        komut.Parameters.AddWithValue("?", BBelgeNo.Text)
+        komut.ExecuteNonQuery()
+        baglanti.Close()
+
+        Me.Close()
+        SFaturaListe.Close()
+        SFaturaListe.Show()
+    End Sub
+
+    Private Sub ÖNİZLEME_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ÖNİZLEME.Click
+        PrintPreviewDialog1.Document = PrintDocument1
+        PrintPreviewDialog1.ShowDialog()
+    End Sub
+
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        FaturaSayfası.Çiz(Me, e)
+    End Sub
 
 End Class

@@ -174,13 +174,13 @@ Partial Public Class SfaturaEkle
     End Sub
 
     Private Sub dg1_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg1.CellContentClick
-        ' Column positions follow the table's column order, because the grid is bound to select *.
-        ' Column 9 holds the line number that SİL_Click uses to delete.
+        ' Column positions follow the designer's column order: Column6 (HMiktar) stands at 4 and
+        ' Column5 (HBirim) at 5. Column 9 holds the line number that SİL_Click uses to delete.
         HStokKodu.Text = dg1.Item(1, e.RowIndex).Value
         HStokAdı.Text = dg1.Item(2, e.RowIndex).Value
         HKdvOranı.Text = dg1.Item(3, e.RowIndex).Value
-        HBirim.Text = dg1.Item(4, e.RowIndex).Value
-        HMiktar.Text = dg1.Item(5, e.RowIndex).Value
+        HBirim.Text = dg1.Item(5, e.RowIndex).Value
+        HMiktar.Text = dg1.Item(4, e.RowIndex).Value
         HFiyat.Text = dg1.Item(6, e.RowIndex).Value
         HTutar.Text = dg1.Item(7, e.RowIndex).Value
         HHSatırNo.Text = dg1.Item(9, e.RowIndex).Value

@@ -16,7 +16,7 @@ Namespace Global.System.Data.OleDb
         Friend Yol As String
 
         Public Sub New(ByVal connectionString As String)
-            Dosya = Regex.Match(connectionString, "Data Source=([^;]*)", RegexOptions.IgnoreCase).Groups(1).Value.Trim()
+            Dosya = Regex.Match(connectionString, "Data Source=([^;]*)", RegexOptions.IgnoreCase Or RegexOptions.CultureInvariant).Groups(1).Value.Trim()
         End Sub
 
         ' Like Jet, a relative Data Source is resolved against the working directory when the
@@ -111,7 +111,7 @@ Namespace Global.System.Data.OleDb
                         While okuyucu.Read()
                             Dim ad As String = okuyucu.GetString(1)
                             adlar(Katla(ad)) = ad
-                            If Regex.IsMatch(okuyucu.GetString(2), "INT|REAL|FLOA|DOUB|NUM|DEC", RegexOptions.IgnoreCase) Then sayısal.Add(Katla(ad))
+                            If Regex.IsMatch(okuyucu.GetString(2), "INT|REAL|FLOA|DOUB|NUM|DEC", RegexOptions.IgnoreCase Or RegexOptions.CultureInvariant) Then sayısal.Add(Katla(ad))
                         End While
                     End Using
                 End Using
@@ -127,11 +127,11 @@ Namespace Global.System.Data.OleDb
             Dim adlar As Dictionary(Of String, String) = ŞemaAdları(dosya)
 
             ' DELETE * FROM T and DELETE T.c FROM T delete whole rows.
-            Dim sql As String = Regex.Replace(ole.CommandText, "^\s*DELETE\s+\S+\s+FROM\b", "DELETE FROM", RegexOptions.IgnoreCase)
+            Dim sql As String = Regex.Replace(ole.CommandText, "^\s*DELETE\s+\S+\s+FROM\b", "DELETE FROM", RegexOptions.IgnoreCase Or RegexOptions.CultureInvariant)
             ' SQLite takes no table name before a SET target: UPDATE T SET T.c = … drops the "T.".
-            Dim güncellenen As String = Katla(Regex.Match(sql, "^\s*UPDATE\s+\[?([\p{L}_][\p{L}\p{N}_]*)", RegexOptions.IgnoreCase).Groups(1).Value)
+            Dim güncellenen As String = Katla(Regex.Match(sql, "^\s*UPDATE\s+\[?([\p{L}_][\p{L}\p{N}_]*)", RegexOptions.IgnoreCase Or RegexOptions.CultureInvariant).Groups(1).Value)
             ' INSERT INTO T (a, b) VALUES (?, ?): each ? goes to the column at its place.
-            Dim ekle As Match = Regex.Match(sql, "^\s*INSERT\s+INTO\s+\S+\s*\(([^)]*)\)\s*VALUES\s*\(([^)]*)\)", RegexOptions.IgnoreCase)
+            Dim ekle As Match = Regex.Match(sql, "^\s*INSERT\s+INTO\s+\S+\s*\(([^)]*)\)\s*VALUES\s*\(([^)]*)\)", RegexOptions.IgnoreCase Or RegexOptions.CultureInvariant)
             Dim ekleSütunları As New List(Of String)
             If ekle.Success Then
                 Dim değerler() As String = ekle.Groups(2).Value.Split(","c)

@@ -92,13 +92,29 @@ Friend Class Ekran
         Return nesne.GetType().GetField(ad, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(nesne)
     End Function
 
-    ' A key pressed in a control, and a cell clicked in a grid, as the user raises them.
-    Public Shared Sub Tuş(ByVal kutu As Control, ByVal tuş As Keys)
+    ' What the user does: brings a control's tab to the front, then presses a key in it, clicks
+    ' it, or clicks a cell of a grid.
+    Public Shared Sub Göster(ByVal kutu As Control)
+        Dim üst As Control = kutu.Parent
+        While üst IsNot Nothing
+            If TypeOf üst Is TabPage Then CType(üst.Parent, TabControl).SelectedTab = üst
+            üst = üst.Parent
+        End While
         kutu.Select()
+    End Sub
+
+    Public Shared Sub Tuş(ByVal kutu As Control, ByVal tuş As Keys)
+        Göster(kutu)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kutu, {New KeyEventArgs(tuş)})
     End Sub
 
+    Public Shared Sub Tıkla(ByVal düğme As Button)
+        Göster(düğme)
+        düğme.PerformClick()
+    End Sub
+
     Public Shared Sub Hücre(ByVal tablo As DataGridView, ByVal olay As String, ByVal sütun As Integer, ByVal satır As Integer)
+        Göster(tablo)
         GetType(DataGridView).GetMethod("On" & olay, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(DataGridViewCellEventArgs)}, Nothing).Invoke(tablo, {New DataGridViewCellEventArgs(sütun, satır)})
     End Sub
 
@@ -117,21 +133,23 @@ Friend Class Ekran
     ' The preview's print button: the page goes to the PDF printer, and its text comes back.
     Public Sub Yazdır(ByVal önizleme As Form)
         Dim klasör As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim önce As New HashSet(Of String)(If(Directory.Exists(klasör), Directory.GetFiles(klasör), {}))
+        Dim başlangıç As DateTime = DateTime.UtcNow
         Dim belge As PrintDocument = CType(önizleme, PrintPreviewDialog).Document
-        belge.PrintController = New StandardPrintController
+        belge.PrintController = New Yazıcı
         belge.Print()
         önizleme.Close()
+        ' cups-pdf writes each job under the same name, so the page is the file written since.
         For i As Integer = 1 To 200
             Thread.Sleep(100)
             If Not Directory.Exists(klasör) Then Continue For
             For Each pdf In Directory.GetFiles(klasör, "*.pdf")
-                If önce.Contains(pdf) Then Continue For
+                If File.GetLastWriteTimeUtc(pdf) < başlangıç Then Continue For
                 Thread.Sleep(500)
-                Dim metin As New Process With {.StartInfo = New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}}
+                Dim metin As New Process With {.StartInfo = New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8}}
                 metin.Start()
                 Sayfa = metin.StandardOutput.ReadToEnd()
                 metin.WaitForExit()
+                File.Delete(pdf)
                 Return
             Next
         Next
@@ -139,4 +157,16 @@ Friend Class Ekran
     End Sub
 
     Public Sayfa As String
+
+    ' Mono's printer Graphics counts a display unit as a point, where Windows counts 1/100 inch;
+    ' this scales the page back, so that it lands on the paper as it does there.
+    Private Class Yazıcı
+        Inherits StandardPrintController
+
+        Public Overrides Function OnStartPage(ByVal document As PrintDocument, ByVal e As PrintPageEventArgs) As Graphics
+            Dim g As Graphics = MyBase.OnStartPage(document, e)
+            g.ScaleTransform(0.72F, 0.72F)
+            Return g
+        End Function
+    End Class
 End Class
