@@ -4,6 +4,7 @@ set -e
 cd "$(dirname "$0")"
 . scripts/session.sh
 dotnet build tests/MOBIL.Tests/MOBIL.Tests.vbproj -nologo -v q
+rm -f tests/MOBIL.Tests/bin/results.xml
 packages=$(dotnet nuget locals global-packages --list | sed 's/^[^:]*: *//')
 set +e
 mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \

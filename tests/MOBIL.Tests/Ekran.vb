@@ -19,6 +19,7 @@ Friend Class Ekran
     ' What to do with each other modal window, in order; one with nothing left is closed.
     Private ReadOnly Pencereler As New Queue(Of Action(Of Form))
     Private ReadOnly Görülen As New HashSet(Of Form)
+    Private PencereHatası As Exception
 
     Private Sub New()
         Klasör = Path.Combine(Path.GetTempPath(), "mobil-" & Guid.NewGuid().ToString("N"))
@@ -43,12 +44,13 @@ Friend Class Ekran
                 saat.Start()
                 Try
                     adımlar(ekran)
+                    hata = ekran.PencereHatası
                 Catch ex As Exception
-                    hata = ex
+                    hata = If(ekran.PencereHatası, ex)
                 Finally
                     saat.Stop()
                     For Each f As Form In New ArrayList(Application.OpenForms)
-                        f.Dispose()
+                        If Not f.InvokeRequired Then f.Dispose()
                     Next
                 End Try
             End Sub)
@@ -71,8 +73,11 @@ Friend Class Ekran
 
     Private Sub Cevapla(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In New ArrayList(Application.OpenForms)
-            If Not f.Modal OrElse Not f.Visible OrElse Görülen.Contains(f) Then Continue For
+            ' Only this test's windows: another's belong to another thread.
+            If f.InvokeRequired OrElse Not f.Modal OrElse Not f.Visible OrElse Görülen.Contains(f) Then Continue For
             Görülen.Add(f)
+            ' A dialog that closes may open again, and is answered again then.
+            AddHandler f.FormClosed, Sub() Görülen.Remove(f)
             If f.GetType().Name = "MessageBoxForm" Then
                 Mesajlar.Add(CStr(Alan(f, "msgbox_text")))
                 If CType(Alan(f, "msgbox_buttons"), MessageBoxButtons) = MessageBoxButtons.YesNo Then
@@ -81,7 +86,13 @@ Friend Class Ekran
                     f.DialogResult = DialogResult.OK
                 End If
             ElseIf Pencereler.Count > 0 Then
-                Pencereler.Dequeue()(f)
+                ' A failure in here would stop in Mono's error dialog; it is kept for the test.
+                Try
+                    Pencereler.Dequeue()(f)
+                Catch ex As Exception
+                    If PencereHatası Is Nothing Then PencereHatası = ex
+                    f.Close()
+                End Try
             Else
                 f.Close()
             End If
