@@ -76,55 +76,67 @@ Namespace Global.System.Data.OleDb
     ''' Turns a command's Jet SQL into SQLite's and binds its values by position.
     ''' </summary>
     Friend Module JetSql
-        ' For each database file: its column and table names by their folded form, and which
-        ' columns are numeric.
-        Private ReadOnly ŞemaAdları As New Dictionary(Of String, Dictionary(Of String, String))
-        Private ReadOnly SayısalSütunlar As New Dictionary(Of String, HashSet(Of String))
+        Private Class Tablo
+            Public Ad As String
+            ' Column names by their folded form, and the folded names of the numeric ones.
+            Public ReadOnly Sütunlar As New Dictionary(Of String, String)
+            Public ReadOnly Sayısal As New HashSet(Of String)
+        End Class
+
+        ' For each database file, its tables by their folded names.
+        Private ReadOnly Şemalar As New Dictionary(Of String, Dictionary(Of String, Tablo))
 
         Private ReadOnly Parça As New Regex("'(?:[^']|'')*'|\[[^\]]*\]|[\p{L}_][\p{L}\p{N}_]*|\s+|.")
 
         ' Jet compares names without case, Turkish letters included: isim1 is İsim1.
         Private Function Katla(ByVal ad As String) As String
             Dim sb As New Text.StringBuilder
-            For Each c As Char In ad
+            For Each c As Char In ad.Trim("["c, "]"c)
                 sb.Append(If("İIıi".IndexOf(c) >= 0, "i"c, Char.ToLowerInvariant(c)))
             Next
             Return sb.ToString
         End Function
 
-        Private Sub ŞemaOku(ByVal dosya As String, ByVal bağlantı As SqliteConnection)
-            If ŞemaAdları.ContainsKey(dosya) Then Exit Sub
-            Dim adlar As New Dictionary(Of String, String)
-            Dim sayısal As New HashSet(Of String)
-            Dim tablolar As New List(Of String)
+        Private Function ŞemaOku(ByVal dosya As String, ByVal bağlantı As SqliteConnection) As Dictionary(Of String, Tablo)
+            If Şemalar.ContainsKey(dosya) Then Return Şemalar(dosya)
+            Dim tablolar As New Dictionary(Of String, Tablo)
             Using komut As New SqliteCommand("select name from sqlite_master where type='table'", bağlantı)
                 Using okuyucu = komut.ExecuteReader()
                     While okuyucu.Read()
-                        tablolar.Add(okuyucu.GetString(0))
+                        tablolar(Katla(okuyucu.GetString(0))) = New Tablo With {.Ad = okuyucu.GetString(0)}
                     End While
                 End Using
             End Using
-            For Each tablo As String In tablolar
-                adlar(Katla(tablo)) = tablo
-                Using komut As New SqliteCommand("pragma table_info([" & tablo & "])", bağlantı)
+            For Each tablo As Tablo In tablolar.Values
+                Using komut As New SqliteCommand("pragma table_info([" & tablo.Ad & "])", bağlantı)
                     Using okuyucu = komut.ExecuteReader()
                         While okuyucu.Read()
                             Dim ad As String = okuyucu.GetString(1)
-                            adlar(Katla(ad)) = ad
-                            If Regex.IsMatch(okuyucu.GetString(2), "INT|REAL|FLOA|DOUB|NUM|DEC", RegexOptions.IgnoreCase Or RegexOptions.CultureInvariant) Then sayısal.Add(Katla(ad))
+                            tablo.Sütunlar(Katla(ad)) = ad
+                            If Regex.IsMatch(okuyucu.GetString(2), "INT|REAL|FLOA|DOUB|NUM|DEC", RegexOptions.IgnoreCase Or RegexOptions.CultureInvariant) Then tablo.Sayısal.Add(Katla(ad))
                         End While
                     End Using
                 End Using
             Next
-            ŞemaAdları(dosya) = adlar
-            SayısalSütunlar(dosya) = sayısal
-        End Sub
+            Şemalar(dosya) = tablolar
+            Return tablolar
+        End Function
 
         Function SqliteKomutu(ByVal ole As OleDbCommand) As SqliteCommand
             Dim bağlantı As SqliteConnection = ole.Connection.Sqlite
-            Dim dosya As String = ole.Connection.Yol
-            ŞemaOku(dosya, bağlantı)
-            Dim adlar As Dictionary(Of String, String) = ŞemaAdları(dosya)
+            ' The names that the statement's tables know: theirs and their columns'.
+            Dim adlar As New Dictionary(Of String, String)
+            Dim sayısal As New HashSet(Of String)
+            Dim şema As Dictionary(Of String, Tablo) = ŞemaOku(ole.Connection.Yol, bağlantı)
+            For Each m As Match In Parça.Matches(ole.CommandText)
+                Dim tablo As Tablo = Nothing
+                If Not şema.TryGetValue(Katla(m.Value), tablo) Then Continue For
+                adlar(Katla(tablo.Ad)) = tablo.Ad
+                For Each sütun In tablo.Sütunlar
+                    adlar(sütun.Key) = sütun.Value
+                Next
+                sayısal.UnionWith(tablo.Sayısal)
+            Next
 
             ' DELETE * FROM T and DELETE T.c FROM T delete whole rows.
             Dim sql As String = Regex.Replace(ole.CommandText, "^\s*DELETE\s+\S+\s+FROM\b", "DELETE FROM", RegexOptions.IgnoreCase Or RegexOptions.CultureInvariant)
@@ -137,7 +149,7 @@ Namespace Global.System.Data.OleDb
                 Dim değerler() As String = ekle.Groups(2).Value.Split(","c)
                 Dim sütunlar() As String = ekle.Groups(1).Value.Split(","c)
                 For i As Integer = 0 To değerler.Length - 1
-                    If değerler(i).Trim = "?" Then ekleSütunları.Add(Katla(sütunlar(i).Trim.Trim("["c, "]"c)))
+                    If değerler(i).Trim = "?" Then ekleSütunları.Add(Katla(sütunlar(i).Trim))
                 Next
             End If
 
@@ -151,7 +163,7 @@ Namespace Global.System.Data.OleDb
             For i As Integer = 0 To parçalar.Count - 1
                 Dim p As String = parçalar(i)
                 If p.StartsWith("[") OrElse Char.IsLetter(p(0)) OrElse p(0) = "_"c Then
-                    Dim ad As String = Katla(p.Trim("["c, "]"c))
+                    Dim ad As String = Katla(p)
                     If ad = güncellenen AndAlso i + 1 < parçalar.Count AndAlso parçalar(i + 1) = "." Then
                         i += 1
                         Continue For
@@ -166,7 +178,7 @@ Namespace Global.System.Data.OleDb
                     If hedefler.Count < ekleSütunları.Count Then
                         hedefler.Add(ekleSütunları(hedefler.Count))
                     ElseIf eşittir > 0 AndAlso parçalar(eşittir) = "=" Then
-                        hedefler.Add(Katla(parçalar(Önceki(parçalar, eşittir)).Trim("["c, "]"c)))
+                        hedefler.Add(Katla(parçalar(Önceki(parçalar, eşittir))))
                     Else
                         hedefler.Add("")
                     End If
@@ -180,7 +192,7 @@ Namespace Global.System.Data.OleDb
                 ' Text bound to a numeric column is read as a number in the current culture, as
                 ' Jet reads it with the Windows locale: "1.234,50" is 1234.5 under tr-TR.
                 Dim sayı As Double
-                If TypeOf değer Is String AndAlso k < hedefler.Count AndAlso SayısalSütunlar(dosya).Contains(hedefler(k)) AndAlso
+                If TypeOf değer Is String AndAlso k < hedefler.Count AndAlso sayısal.Contains(hedefler(k)) AndAlso
                    Double.TryParse(CStr(değer), NumberStyles.Number, CultureInfo.CurrentCulture, sayı) Then değer = sayı
                 komut.Parameters.Add(New SqliteParameter With {.Value = değer})
             Next

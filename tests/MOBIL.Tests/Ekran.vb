@@ -86,13 +86,19 @@ Friend Class Ekran
                     f.DialogResult = DialogResult.OK
                 End If
             ElseIf Pencereler.Count > 0 Then
-                ' A failure in here would stop in Mono's error dialog; it is kept for the test.
-                Try
-                    Pencereler.Dequeue()(f)
-                Catch ex As Exception
-                    If PencereHatası Is Nothing Then PencereHatası = ex
-                    f.Close()
-                End Try
+                ' It runs from the window's own loop, not inside this tick, so that the windows it
+                ' opens are answered too. A failure in it would stop in Mono's error dialog; it is
+                ' kept for the test instead.
+                Dim ne As Action(Of Form) = Pencereler.Dequeue()
+                f.BeginInvoke(New Action(
+                    Sub()
+                        Try
+                            ne(f)
+                        Catch ex As Exception
+                            If PencereHatası Is Nothing Then PencereHatası = ex
+                            f.Close()
+                        End Try
+                    End Sub))
             Else
                 f.Close()
             End If
