@@ -19,6 +19,7 @@ Friend Class Ekran
     ' What to do with each other modal window, in order; one with nothing left is closed.
     Private ReadOnly Pencereler As New Queue(Of Action(Of Form))
     Private ReadOnly Görülen As New HashSet(Of Form)
+    Private ReadOnly Açılanlar As New HashSet(Of Form)
     Private PencereHatası As Exception
 
     Private Sub New()
@@ -49,8 +50,13 @@ Friend Class Ekran
                     hata = If(ekran.PencereHatası, ex)
                 Finally
                     saat.Stop()
+                    ' Every window the steps opened is disposed here: one left to the finalizer
+                    ' would crash Mono (a finalized Form lays out its disposed owner).
                     For Each f As Form In New ArrayList(Application.OpenForms)
-                        If Not f.InvokeRequired Then f.Dispose()
+                        If Not f.InvokeRequired Then ekran.Açılanlar.Add(f)
+                    Next
+                    For Each f As Form In ekran.Açılanlar
+                        f.Dispose()
                     Next
                 End Try
             End Sub)
@@ -74,7 +80,9 @@ Friend Class Ekran
     Private Sub Cevapla(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In New ArrayList(Application.OpenForms)
             ' Only this test's windows: another's belong to another thread.
-            If f.InvokeRequired OrElse Not f.Modal OrElse Not f.Visible OrElse Görülen.Contains(f) Then Continue For
+            If f.InvokeRequired Then Continue For
+            Açılanlar.Add(f)
+            If Not f.Modal OrElse Not f.Visible OrElse Görülen.Contains(f) Then Continue For
             Görülen.Add(f)
             ' A dialog that closes may open again, and is answered again then.
             AddHandler f.FormClosed, Sub() Görülen.Remove(f)
