@@ -124,20 +124,6 @@ Namespace Global.System.Data.OleDb
 
         Function SqliteKomutu(ByVal ole As OleDbCommand) As SqliteCommand
             Dim bağlantı As SqliteConnection = ole.Connection.Sqlite
-            ' The names that the statement's tables know: theirs and their columns'.
-            Dim adlar As New Dictionary(Of String, String)
-            Dim sayısal As New HashSet(Of String)
-            Dim şema As Dictionary(Of String, Tablo) = ŞemaOku(ole.Connection.Yol, bağlantı)
-            For Each m As Match In Parça.Matches(ole.CommandText)
-                Dim tablo As Tablo = Nothing
-                If Not şema.TryGetValue(Katla(m.Value), tablo) Then Continue For
-                adlar(Katla(tablo.Ad)) = tablo.Ad
-                For Each sütun In tablo.Sütunlar
-                    adlar(sütun.Key) = sütun.Value
-                Next
-                sayısal.UnionWith(tablo.Sayısal)
-            Next
-
             ' DELETE * FROM T and DELETE T.c FROM T delete whole rows.
             Dim sql As String = Regex.Replace(ole.CommandText, "^\s*DELETE\s+\S+\s+FROM\b", "DELETE FROM", RegexOptions.IgnoreCase Or RegexOptions.CultureInvariant)
             ' SQLite takes no table name before a SET target: UPDATE T SET T.c = … drops the "T.".
@@ -157,6 +143,20 @@ Namespace Global.System.Data.OleDb
             For Each m As Match In Parça.Matches(sql)
                 parçalar.Add(m.Value)
             Next
+            ' The names that the statement's tables know: theirs and their columns'.
+            Dim adlar As New Dictionary(Of String, String)
+            Dim sayısal As New HashSet(Of String)
+            Dim şema As Dictionary(Of String, Tablo) = ŞemaOku(ole.Connection.Yol, bağlantı)
+            For Each p As String In parçalar
+                Dim tablo As Tablo = Nothing
+                If Not şema.TryGetValue(Katla(p), tablo) Then Continue For
+                adlar(Katla(tablo.Ad)) = tablo.Ad
+                For Each sütun In tablo.Sütunlar
+                    adlar(sütun.Key) = sütun.Value
+                Next
+                sayısal.UnionWith(tablo.Sayısal)
+            Next
+
             ' The column that each ? is bound to: by its place in an INSERT, else "column = ?".
             Dim hedefler As New List(Of String)
             Dim sonuç As New Text.StringBuilder
