@@ -117,8 +117,9 @@ Public Class FCariWin
         dataAdapter1.Fill(dataTable1)
 
         ' Rebinding replaces the grid's rows, which moves the current row. RowEnter then refreshes
-        ' SeçilenEnter to the first match.
+        ' SeçilenEnter to the first match; with no match it is emptied, so Tamam picks no one.
         dgcari.DataSource = dataTable1
+        If dataTable1.Rows.Count = 0 Then SeçilenEnter.Text = ""
         oledbConnection1.Close()
 
     End Sub
@@ -306,7 +307,7 @@ Public Class FCariWin
     Private Sub TAMAM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TAMAM.Click
         Dim CARİNODEGER As String
         ' SeçilenEnter holds the code of the last row entered in the grid. It is empty if the grid
-        ' never had a current row.
+        ' never had a current row, and then no customer is found and none is copied.
         CARİNODEGER = SeçilenEnter.Text
         Dim cnx1bars As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
 
@@ -319,7 +320,7 @@ Public Class FCariWin
         dtr1bars.Fill(dtb1bars)
 
         cnx1bars.Close()
-        If İşlem.Text = "SFATURA" Then
+        If İşlem.Text = "SFATURA" And dtb1bars.Rows.Count > 0 Then
             SfaturaEkle.BCariKodu.Text = dtb1bars.Rows(0).ItemArray(0).ToString
             SfaturaEkle.BÜnvan1.Text = dtb1bars.Rows(0).ItemArray(1).ToString
             SfaturaEkle.Bünvan2.Text = dtb1bars.Rows(0).ItemArray(2).ToString

@@ -68,41 +68,48 @@ Public Class FaturaNoDeg
             cnn.Open()
             kmt.Connection = cnn
 
-            kmt.CommandText = "UPDATE SFATURAB SET [BBelgeNo]=? where BBelgeNo= ?"
-            kmt.Parameters.AddWithValue("?", Yeni.Text)
-            kmt.Parameters.AddWithValue("?", Eski.Text)
-            kmt.ExecuteNonQuery()
-            ' The command is reused for the next statement, so old parameters must be cleared or
-            ' they would shift the positional binding.
-            kmt.Parameters.Clear()
+            ' The four updates are one transaction: if one of them fails, closing the connection
+            ' rolls back the others, so no table is left with the old number.
+            kmt.Transaction = cnn.BeginTransaction()
+            Try
+                kmt.CommandText = "UPDATE SFATURAB SET [BBelgeNo]=? where BBelgeNo= ?"
+                kmt.Parameters.AddWithValue("?", Yeni.Text)
+                kmt.Parameters.AddWithValue("?", Eski.Text)
+                kmt.ExecuteNonQuery()
+                ' The command is reused for the next statement, so old parameters must be cleared or
+                ' they would shift the positional binding.
+                kmt.Parameters.Clear()
 
-            kmt.CommandText = "UPDATE SFATURAH SET [HBelgeNo]=? where HBelgeNo= ?"
-            kmt.Parameters.AddWithValue("?", Yeni.Text)
-            kmt.Parameters.AddWithValue("?", Eski.Text)
-            kmt.ExecuteNonQuery()
-            kmt.Parameters.Clear()
+                kmt.CommandText = "UPDATE SFATURAH SET [HBelgeNo]=? where HBelgeNo= ?"
+                kmt.Parameters.AddWithValue("?", Yeni.Text)
+                kmt.Parameters.AddWithValue("?", Eski.Text)
+                kmt.ExecuteNonQuery()
+                kmt.Parameters.Clear()
 
-            ' The description is rebuilt from the new number and the row's isim1, e.g. new number
-            ' 1045 and isim1 "ABC" give "S.Ft. 1045 - ABC". The BelgeTürü filter leaves a purchase
-            ' invoice with the same number untouched.
-            kmt.CommandText = "UPDATE FIS_CARI SET FIS_CARI.Açıklama = 'S.Ft. ' + ? + ' - ' + FIS_CARI.isim1,FIS_CARI.BelgeNo=? WHERE FIS_CARI.BelgeNo=? and  FIS_CARI.BelgeTürü='SFATURA'"
-            ' OleDb ignores parameter names and binds by position, so the values must be added in
-            ' placeholder order: new number for the text, new number for BelgeNo, then old number
-            ' for the WHERE.
-            kmt.Parameters.AddWithValue("?", Yeni.Text)
-            kmt.Parameters.AddWithValue("?", Yeni.Text)
-            kmt.Parameters.AddWithValue("?", Eski.Text)
-            kmt.ExecuteNonQuery()
-            kmt.Parameters.Clear()
+                ' The description is rebuilt from the new number and the row's isim1, e.g. new number
+                ' 1045 and isim1 "ABC" give "S.Ft. 1045 - ABC". The BelgeTürü filter leaves a purchase
+                ' invoice with the same number untouched.
+                kmt.CommandText = "UPDATE FIS_CARI SET FIS_CARI.Açıklama = 'S.Ft. ' + ? + ' - ' + FIS_CARI.isim1,FIS_CARI.BelgeNo=? WHERE FIS_CARI.BelgeNo=? and  FIS_CARI.BelgeTürü='SFATURA'"
+                ' OleDb ignores parameter names and binds by position, so the values must be added in
+                ' placeholder order: new number for the text, new number for BelgeNo, then old number
+                ' for the WHERE.
+                kmt.Parameters.AddWithValue("?", Yeni.Text)
+                kmt.Parameters.AddWithValue("?", Yeni.Text)
+                kmt.Parameters.AddWithValue("?", Eski.Text)
+                kmt.ExecuteNonQuery()
+                kmt.Parameters.Clear()
 
-            ' Same rebuild as the account entries, but with CariKodu after the number.
-            kmt.CommandText = "UPDATE FIS_STOK SET FIS_STOK.Açıklama = 'S.Ft. ' + ? + ' - ' + FIS_STOK.CariKodu,FIS_STOK.BelgeNo=? WHERE FIS_STOK.BelgeNo=? and  FIS_STOK.BelgeTürü='SFATURA'"
-            kmt.Parameters.AddWithValue("?", Yeni.Text)
-            kmt.Parameters.AddWithValue("?", Yeni.Text)
-            kmt.Parameters.AddWithValue("?", Eski.Text)
-            kmt.ExecuteNonQuery()
-            kmt.Parameters.Clear()
-            cnn.Close()
+                ' Same rebuild as the account entries, but with CariKodu after the number.
+                kmt.CommandText = "UPDATE FIS_STOK SET FIS_STOK.Açıklama = 'S.Ft. ' + ? + ' - ' + FIS_STOK.CariKodu,FIS_STOK.BelgeNo=? WHERE FIS_STOK.BelgeNo=? and  FIS_STOK.BelgeTürü='SFATURA'"
+                kmt.Parameters.AddWithValue("?", Yeni.Text)
+                kmt.Parameters.AddWithValue("?", Yeni.Text)
+                kmt.Parameters.AddWithValue("?", Eski.Text)
+                kmt.ExecuteNonQuery()
+                kmt.Parameters.Clear()
+                kmt.Transaction.Commit()
+            Finally
+                cnn.Close()
+            End Try
 
             SFaturaListe.Close()
             SFaturaListe.Show()
@@ -148,34 +155,41 @@ Public Class FaturaNoDeg
             cnn.Open()
             kmt.Connection = cnn
 
-            kmt.CommandText = "UPDATE AFATURAB SET [BBelgeNo]=? where BBelgeNo= ?"
-            kmt.Parameters.AddWithValue("?", Yeni.Text)
-            kmt.Parameters.AddWithValue("?", Eski.Text)
-            kmt.ExecuteNonQuery()
-            kmt.Parameters.Clear()
+            ' The four updates are one transaction: if one of them fails, closing the connection
+            ' rolls back the others, so no table is left with the old number.
+            kmt.Transaction = cnn.BeginTransaction()
+            Try
+                kmt.CommandText = "UPDATE AFATURAB SET [BBelgeNo]=? where BBelgeNo= ?"
+                kmt.Parameters.AddWithValue("?", Yeni.Text)
+                kmt.Parameters.AddWithValue("?", Eski.Text)
+                kmt.ExecuteNonQuery()
+                kmt.Parameters.Clear()
 
-            kmt.CommandText = "UPDATE AFATURAH SET [HBelgeNo]=? where HBelgeNo= ?"
-            kmt.Parameters.AddWithValue("?", Yeni.Text)
-            kmt.Parameters.AddWithValue("?", Eski.Text)
-            kmt.ExecuteNonQuery()
-            kmt.Parameters.Clear()
+                kmt.CommandText = "UPDATE AFATURAH SET [HBelgeNo]=? where HBelgeNo= ?"
+                kmt.Parameters.AddWithValue("?", Yeni.Text)
+                kmt.Parameters.AddWithValue("?", Eski.Text)
+                kmt.ExecuteNonQuery()
+                kmt.Parameters.Clear()
 
-            ' Same as the sales case, with the 'A.Ft. ' prefix and the AFATURA type.
-            kmt.CommandText = "UPDATE FIS_CARI SET FIS_CARI.Açıklama = 'A.Ft. ' + ? + ' - ' + FIS_CARI.isim1,FIS_CARI.BelgeNo=? WHERE FIS_CARI.BelgeNo=? and  FIS_CARI.BelgeTürü='AFATURA'"
-            kmt.Parameters.AddWithValue("?", Yeni.Text)
-            kmt.Parameters.AddWithValue("?", Yeni.Text)
-            kmt.Parameters.AddWithValue("?", Eski.Text)
-            kmt.ExecuteNonQuery()
-            kmt.Parameters.Clear()
+                ' Same as the sales case, with the 'A.Ft. ' prefix and the AFATURA type.
+                kmt.CommandText = "UPDATE FIS_CARI SET FIS_CARI.Açıklama = 'A.Ft. ' + ? + ' - ' + FIS_CARI.isim1,FIS_CARI.BelgeNo=? WHERE FIS_CARI.BelgeNo=? and  FIS_CARI.BelgeTürü='AFATURA'"
+                kmt.Parameters.AddWithValue("?", Yeni.Text)
+                kmt.Parameters.AddWithValue("?", Yeni.Text)
+                kmt.Parameters.AddWithValue("?", Eski.Text)
+                kmt.ExecuteNonQuery()
+                kmt.Parameters.Clear()
 
-            kmt.CommandText = "UPDATE FIS_STOK SET FIS_STOK.Açıklama = 'A.Ft. ' + ? + ' - ' + FIS_STOK.CariKodu,FIS_STOK.BelgeNo=? WHERE FIS_STOK.BelgeNo=? and  FIS_STOK.BelgeTürü='AFATURA'"
-            kmt.Parameters.AddWithValue("?", Yeni.Text)
-            kmt.Parameters.AddWithValue("?", Yeni.Text)
-            kmt.Parameters.AddWithValue("?", Eski.Text)
-            kmt.ExecuteNonQuery()
-            kmt.Parameters.Clear()
+                kmt.CommandText = "UPDATE FIS_STOK SET FIS_STOK.Açıklama = 'A.Ft. ' + ? + ' - ' + FIS_STOK.CariKodu,FIS_STOK.BelgeNo=? WHERE FIS_STOK.BelgeNo=? and  FIS_STOK.BelgeTürü='AFATURA'"
+                kmt.Parameters.AddWithValue("?", Yeni.Text)
+                kmt.Parameters.AddWithValue("?", Yeni.Text)
+                kmt.Parameters.AddWithValue("?", Eski.Text)
+                kmt.ExecuteNonQuery()
+                kmt.Parameters.Clear()
 
-            cnn.Close()
+                kmt.Transaction.Commit()
+            Finally
+                cnn.Close()
+            End Try
 
             MsgBox("Değiştirme işlemi yapıldı.")
         End If

@@ -30,6 +30,19 @@ Namespace Global.System.Data.OleDb
         Public Sub Close()
             If Sqlite IsNot Nothing Then Sqlite.Close()
         End Sub
+
+        Public Function BeginTransaction() As OleDbTransaction
+            Return New OleDbTransaction With {.Sqlite = Sqlite.BeginTransaction()}
+        End Function
+    End Class
+
+    ' A transaction that is not committed is rolled back when its connection closes, as under Jet.
+    Public Class OleDbTransaction
+        Friend Sqlite As SqliteTransaction
+
+        Public Sub Commit()
+            Sqlite.Commit()
+        End Sub
     End Class
 
     Public Class OleDbParameterCollection
@@ -48,6 +61,7 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbCommand
         Public Property Connection As OleDbConnection
         Public Property CommandText As String
+        Public Property Transaction As OleDbTransaction
         Public ReadOnly Property Parameters As New OleDbParameterCollection
 
         Public Function ExecuteNonQuery() As Integer

@@ -57,4 +57,33 @@ Public Class FaturaNoDegTestleri
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Bir_tablo_değiştirilemezse_hiçbirinde_numara_değişmez()
+        Ekran.Çalıştır(
+            Sub(ekran)
+                Faturalar(ekran)
+                ' The stock movements refuse the change, as a lock or a constraint would.
+                ekran.Sql("create trigger kilit before update on FIS_STOK begin select raise(abort, 'kilitli'); end")
+                Dim hata As Exception = Nothing
+                ekran.Pencere(Sub(f)
+                                  Dim form = CType(f, Global.MOBIL.FaturaNoDeg)
+                                  form.Eski.Text = "100"
+                                  form.Yeni.Text = "101"
+                                  ekran.Soru(MsgBoxResult.Yes)
+                                  hata = Record.Exception(Sub() form.DEĞİŞTİR.PerformClick())
+                                  form.KAPAT.PerformClick()
+                              End Sub)
+                Ekran.Formlar.Giriş.Show()
+                Ekran.Formlar.Giriş.user.Text = "ahmet"
+                Ekran.Formlar.Giriş.FaturaNoDuzeltme.PerformClick()
+
+                Assert.Contains("kilitli", hata.Message)
+                Assert.Equal({"100", "200"}, From r As DataRow In ekran.Sql("select BBelgeNo from SFATURAB order by 1").Rows Select r(0))
+                Assert.Equal("100", ekran.Sql("select HBelgeNo from SFATURAH").Rows(0)(0))
+                Assert.Equal("S.Ft. 100 - ALFA LTD", ekran.Sql("select Açıklama from FIS_CARI where BelgeTürü='SFATURA'").Rows(0)(0))
+                ' The database is free again.
+                ekran.Sql("update SFATURAB set BÜnvan = 'ALFA' where BBelgeNo = '100'")
+            End Sub)
+    End Sub
+
 End Class

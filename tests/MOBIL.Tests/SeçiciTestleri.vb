@@ -31,6 +31,26 @@ Public Class SeçiciTestleri
     End Sub
 
     <Fact>
+    Public Sub FCariWin_TAMAM_aramada_kimse_bulunmayınca_faturaya_cari_koymaz()
+        Ekran.Çalıştır(
+            Sub(ekran)
+                SfaturaEkleTestleri.Kartlar(ekran)
+                ekran.Sql("insert into CARI (CariKodu, İsim1) values ('C2', 'BETA AŞ')")
+                Dim fatura = SfaturaEkleTestleri.YeniFatura(ekran)
+                ekran.Pencere(Sub(f)
+                                  Dim cari = CType(f, Global.MOBIL.FCariWin)
+                                  cari.dgcari.CurrentCell = cari.dgcari(0, 1)
+                                  cari.BulText.Text = "XYZ"
+                                  cari.TAMAM.PerformClick()
+                              End Sub)
+                Ekran.Tıkla(fatura.BCariKodu_Bul)
+
+                Assert.False(Ekran.Formlar.FCariWin.Visible)
+                Assert.Equal({"C1", "ALİ VELİ"}, {fatura.BCariKodu.Text, fatura.BÜnvan1.Text})
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub FStokWİn_kalanı_gösterir_kodda_ve_adda_arar_ve_seçileni_satıra_koyar()
         Ekran.Çalıştır(
             Sub(ekran)
