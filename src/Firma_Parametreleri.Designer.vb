@@ -352,7 +352,7 @@ Partial Class Firma_Parametreleri
         '
         Me.a5.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.a5.Location = New System.Drawing.Point(227, 147)
-        Me.a5.MaxLength = 16
+        Me.a5.MaxLength = 255
         Me.a5.Name = "a5"
         Me.a5.Size = New System.Drawing.Size(134, 23)
         Me.a5.TabIndex = 114
@@ -362,7 +362,7 @@ Partial Class Firma_Parametreleri
         '
         Me.a4.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.a4.Location = New System.Drawing.Point(227, 118)
-        Me.a4.MaxLength = 16
+        Me.a4.MaxLength = 255
         Me.a4.Name = "a4"
         Me.a4.Size = New System.Drawing.Size(134, 23)
         Me.a4.TabIndex = 112

@@ -76,8 +76,11 @@ Partial Public Class Firma_Parametreleri
         comm.Parameters.AddWithValue("@C31", x3.ToString)
         comm.Parameters.AddWithValue("@C41", x4.ToString)
         comm.Parameters.AddWithValue("@Login", Login.Text)
-        comm.ExecuteNonQuery()
-        strconn.Close()
+        Try
+            comm.ExecuteNonQuery()
+        Finally
+            strconn.Close()
+        End Try
         MsgBox("Değiştirme işlemi yapıldı.")
     End Sub
 
@@ -89,8 +92,11 @@ Partial Public Class Firma_Parametreleri
         Dim dt2 As DataTable
         MyConnection.Open()
         dt2 = New DataTable
-        sorgu.Fill(dt2)
-        MyConnection.Close()
+        Try
+            sorgu.Fill(dt2)
+        Finally
+            MyConnection.Close()
+        End Try
         ' Only the first row is used, and its fields are read by column position 1 to 14, so the
         ' table's column order must match these indexes.
         Dim x As Double = dt2.Rows.Count

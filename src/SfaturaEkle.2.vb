@@ -139,8 +139,11 @@ Partial Public Class SfaturaEkle
             cmd.Parameters.AddWithValue("@HSatirno", HHSatırNo.Text)
             cmd.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
         End If
-        cmd.ExecuteNonQuery()
-        cn.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            cn.Close()
+        End Try
 
 
         'Gridi doldurmak

@@ -24,8 +24,11 @@ Partial Public Class SfaturaEkle
             komut.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
             baglanti.Open()
             Dim tablom As New DataTable
-            komut.Fill(tablom)
-            baglanti.Close()
+            Try
+                komut.Fill(tablom)
+            Finally
+                baglanti.Close()
+            End Try
             Dim kayıtsayısı As Double = tablom.Rows.Count
             If kayıtsayısı > 0 Then
                 MsgBox("Belge numarasını değiştiriniz.")
@@ -375,8 +378,11 @@ Partial Public Class SfaturaEkle
             komut.SelectCommand.Parameters.AddWithValue("?", HStokKodu.Text)
             baglanti.Open()
             Dim tablom As New DataTable
-            komut.Fill(tablom)
-            baglanti.Close()
+            Try
+                komut.Fill(tablom)
+            Finally
+                baglanti.Close()
+            End Try
             Dim kayıtsayısı As Double = tablom.Rows.Count
             ' When nothing matches, the line fields are cleared and the cursor returns to the
             ' code.

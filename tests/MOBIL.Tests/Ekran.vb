@@ -133,6 +133,14 @@ Friend Class Ekran
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kutu, {New KeyEventArgs(tuş)})
     End Sub
 
+    ' Typing: each character reaches the box as a keyboard's does (WM_CHAR).
+    Public Shared Sub Yaz(ByVal kutu As Control, ByVal metin As String)
+        Göster(kutu)
+        For Each harf As Char In metin
+            GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kutu, {Message.Create(kutu.Handle, &H102, New IntPtr(AscW(harf)), IntPtr.Zero)})
+        Next
+    End Sub
+
     Public Shared Sub Tıkla(ByVal düğme As Button)
         Göster(düğme)
         düğme.PerformClick()

@@ -46,7 +46,7 @@ Public Class FiyatVeParametreTestleri
                 Dim giriş = Ekran.Formlar.Giriş
                 giriş.Show()
                 giriş.user.Text = "ahmet"
-                Dim yüklenen As String = Nothing
+                Dim yüklenen As String = Nothing, yazılan As String = Nothing
                 ekran.Pencere(Sub(f)
                                   Dim p = CType(f, Global.MOBIL.Firma_Parametreleri)
                                   yüklenen = String.Join("|", p.Ünvan1.Text, p.İl.Text, p.C11.Checked, p.C21.Checked)
@@ -54,6 +54,11 @@ Public Class FiyatVeParametreTestleri
                                   p.Telefon.Text = "0232 111 22 33"
                                   p.C11.Checked = True
                                   p.C21.Checked = False
+                                  p.a4.Text = ""
+                                  Ekran.Yaz(p.a4, "c:\datasoft\program\dsoftw.exe")
+                                  p.a5.Text = ""
+                                  Ekran.Yaz(p.a5, "c:\datasoft\veri\datats26")
+                                  yazılan = p.a4.Text & "|" & p.a5.Text
                                   ekran.Soru(MsgBoxResult.Yes)
                                   p.KAYDET.PerformClick()
                                   p.KAPAT.PerformClick()
@@ -61,6 +66,7 @@ Public Class FiyatVeParametreTestleri
                 giriş.Parametreler.PerformClick()
 
                 Assert.Equal("MOBİL GIDA|İZMİR|False|True", yüklenen)
+                Assert.Equal("c:\datasoft\program\dsoftw.exe|c:\datasoft\veri\datats26", yazılan)
                 Assert.Equal({"1", "MOBİL GIDA LTD", "İZMİR", "0232 111 22 33", "Evet", "Hayır"}, ekran.Sql("select ID, Ünvan1, İl, Telefon, C11, C21 from PARAMETRELER").Rows(0).ItemArray)
                 Assert.Equal("Değiştirme işlemi yapıldı.", ekran.Mesajlar.Last())
             End Sub)

@@ -88,4 +88,34 @@ Public Class GuncelleTestleri
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Datasoft_yazmayı_bitirince_okunur_ve_dosyalar_serbest_kalır()
+        Ekran.Çalıştır(
+            Sub(ekran)
+                Dim güncelle = Güncelleme(ekran, "STD")
+                ' This Datasoft moves its exports into the data folder a second after it starts.
+                Dim program As String = Path.Combine(ekran.Klasör, "yavaş")
+                Directory.CreateDirectory(program)
+                Directory.CreateDirectory(Path.Combine(ekran.Klasör, "hazır"))
+                File.WriteAllText(Path.Combine(program, "dsoftw"), "#!/bin/sh" & vbLf & "sleep 1" & vbLf & "mv hazır/* DATASOFT/" & vbLf)
+                Process.Start("chmod", "+x """ & Path.Combine(program, "dsoftw") & """").WaitForExit()
+                ekran.Sql("update DATASOFT_CONNECT set ProgramDizini = '" & program & "'")
+                Dim aktar = Sub(dosya As String, kayıt As String, düğme As Button)
+                                File.WriteAllLines(Path.Combine(ekran.Klasör, "hazır", dosya & "2601.TXT"), {kayıt}, Text.Encoding.GetEncoding("ibm857"))
+                                ekran.Soru(MsgBoxResult.Yes)
+                                Ekran.Tıkla(düğme)
+                                ' Nothing holds the file once it is read.
+                                File.Open(Path.Combine(ekran.Klasör, "DATASOFT", dosya & "2601.TXT"), FileMode.Open, FileAccess.ReadWrite, FileShare.None).Dispose()
+                            End Sub
+
+                aktar("STD", Kayıt(1, "S9", 50, "ŞEKER", 213, "12.50"), güncelle.Stokgun)
+                aktar("CRD", Kayıt(1, "C9", 50, "ÖZTÜRK GIDA"), güncelle.CariGun)
+                aktar("BNO", Kayıt(1, "0000000000000042", 17, "ABC0000000000017"), güncelle.BelgenoGun)
+
+                Assert.Equal({"S9", "ŞEKER", 12.5}, ekran.Sql("select StokKodu, Stokİsmi, Fiyat1 from STOK").Rows(0).ItemArray)
+                Assert.Equal("C9", ekran.Sql("select CariKodu from CARI").Rows(0)(0))
+                Assert.Equal("Sipariş no:0000000000000042 - Fatura no:ABC0000000000017", ekran.Mesajlar.Last())
+            End Sub)
+    End Sub
+
 End Class
