@@ -10,9 +10,10 @@ Public Class SFaturaListe
         ' executable's folder.
         Dim baglanti As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
 
-        ' Keeps rows whose Bay and BGün columns contain today's month and day numbers as text,
-        ' with the highest document numbers first.
-        Dim veriadaptoru As New OleDbDataAdapter("select BBelgeNo,BTarih,BÜnvan,BYekün from SFATURAB where Bay like '%" & Now.Month.ToString & "%' and BGün like '%" & Now.Day.ToString & "%' ORDER BY BBelgeNo DESC ", baglanti)
+        ' Keeps today's rows, with the highest document numbers first. BTarih holds the day, month
+        ' and year as SfaturaEkle writes them, e.g. "07.03.2026".
+        Dim veriadaptoru As New OleDbDataAdapter("select BBelgeNo,BTarih,BÜnvan,BYekün from SFATURAB where BTarih = ? ORDER BY BBelgeNo DESC ", baglanti)
+        veriadaptoru.SelectCommand.Parameters.AddWithValue("?", Format(Today, "dd.MM.yyyy"))
         baglanti.Open()
 
         Dim datatablosu As New DataTable
@@ -238,8 +239,11 @@ Public Class SFaturaListe
     End Sub
 
 
+    ' The report's row that the next page starts after; 0 while a report starts.
+    Private raporSatırı As Integer
+
     ''' <summary>
-    ''' Draws the sales invoice report on a single page, using the same filter boxes as the grid,
+    ''' Draws the sales invoice report page by page, using the same filter boxes as the grid,
     ''' with net, tax and gross totals under the rows.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
@@ -256,11 +260,17 @@ Public Class SFaturaListe
 
         Dim h As Integer
         Dim sayac As Integer
-        Dim d As Double
+        Static d As Double
 
 
-        Dim c As Double
-        Dim cc As Double
+        Static c As Double
+        Static cc As Double
+        ' The totals run over all the report's pages.
+        If raporSatırı = 0 Then
+            c = 0
+            d = 0
+            cc = 0
+        End If
 
         Dim baglanti As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         Dim sf As New OleDbDataAdapter("SELECT BBelgeNo,BTarih,BCariKodu,BÜnvan,BToplam,BKdv,BYekün FROM SFATURAB  ORDER BY BBelgeNo ", baglanti)
@@ -324,20 +334,20 @@ Public Class SFaturaListe
         e.Graphics.DrawString("----------", New Font(kl, ks, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120, x)
         e.Graphics.DrawString("----------", New Font(kl, ks, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120, x)
         e.Graphics.DrawString("----------", New Font(kl, ks, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120, x)
-        For h = 1 To v
+        For h = raporSatırı + 1 To v
 
             ' Column indexes follow the SELECT list: 0 BBelgeNo, 1 BTarih, 2 BCariKodu, 3 BÜnvan,
             ' 4 BToplam, 5 BKdv, 6 BYekün.
             Dim u As Date = sh.Rows.Item(h - 1).ItemArray(1).ToString
             Dim r As Double = sh.Rows.Item(h - 1).ItemArray(4).ToString
-            Dim f As Single = CSng(r)
+            Dim f As Double = CDbl(r)
 
             Dim t As String = f.ToString("N2")
             Dim o As Double = sh.Rows.Item(h - 1).ItemArray(5).ToString
-            Dim s0 As Single = CSng(o)
+            Dim s0 As Double = CDbl(o)
             Dim p As String = s0.ToString("N2")
             Dim q As Double = sh.Rows.Item(h - 1).ItemArray(6).ToString
-            Dim r0 As Single = CSng(q)
+            Dim r0 As Double = CDbl(q)
             Dim s1 As String = r0.ToString("N2")
 
 
@@ -352,24 +362,32 @@ Public Class SFaturaListe
             e.Graphics.DrawString(p, New Font(kl, ks, FontStyle.Regular), New SolidBrush(Color.Black), 680, 150 + s, x)
             e.Graphics.DrawString(s1, New Font(kl, ks, FontStyle.Regular), New SolidBrush(Color.Black), 780, 150 + s, x)
 
-            ' Totals are summed as Double and converted to Single only for N2 display below.
+            ' Totals are summed as Double and shown with N2 below.
             c = c + r
             d = d + o
             cc = cc + q
             s = s + 20
             sayac = sayac + h
+            ' A row that would start below the bottom margin goes on the next page, under the
+            ' headings again.
+            If 150 + s > e.MarginBounds.Bottom And h < v Then
+                raporSatırı = h
+                e.HasMorePages = True
+                Exit Sub
+            End If
         Next
+        raporSatırı = 0
         e.Graphics.DrawString("-----------", New Font(kl, ks, FontStyle.Regular), New SolidBrush(Color.Black), 580, 150 + s, x)
         e.Graphics.DrawString("-----------", New Font(kl, ks, FontStyle.Regular), New SolidBrush(Color.Black), 680, 150 + s, x)
         e.Graphics.DrawString("-----------", New Font(kl, ks, FontStyle.Regular), New SolidBrush(Color.Black), 780, 150 + s, x)
 
-        Dim ss As Single = CSng(c)
+        Dim ss As Double = CDbl(c)
         Dim z As String = ss.ToString("N2")
         e.Graphics.DrawString(z, New Font(kl, ks, FontStyle.Regular), New SolidBrush(Color.Black), 580, 170 + s, x)
-        Dim ss1 As Single = CSng(d)
+        Dim ss1 As Double = CDbl(d)
         Dim z1 As String = ss1.ToString("N2")
         e.Graphics.DrawString(z1, New Font(kl, ks, FontStyle.Regular), New SolidBrush(Color.Black), 680, 170 + s, x)
-        Dim ss2 As Single = CSng(cc)
+        Dim ss2 As Double = CDbl(cc)
         Dim z2 As String = ss2.ToString("N2")
         e.Graphics.DrawString(z2, New Font(kl, ks, FontStyle.Regular), New SolidBrush(Color.Black), 780, 170 + s, x)
     End Sub

@@ -64,4 +64,29 @@ Public Class SFaturaListeTestleri
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Açılışta_yalnız_bugünün_faturaları_gelir_ve_rapor_sayfalara_yayılır()
+        Ekran.Çalıştır(
+            Sub(ekran)
+                Dim ay As String = Format(Now, "MM"), gün As String = Format(Now, "dd")
+                ekran.Sql("with recursive n(i) as (select 1 union all select i + 1 from n where i < 60) " &
+                          "insert into SFATURAB (BBelgeNo, BTarih, BÜnvan, BAy, BGün, BToplam, BKDV, BYekün) " &
+                          "select 1000 + i, '" & gün & "." & ay & "." & Now.Year & "', 'ALFA LTD', '" & ay & "', '" & gün & "', 123456.78, 0, 123456.78 from n")
+                ekran.Sql("insert into SFATURAB (BBelgeNo, BTarih, BÜnvan, BAy, BGün, BToplam, BKDV, BYekün) values ('0902', '" & gün & "." & ay & "." & (Now.Year - 1) & "', 'BETA AŞ', '" & ay & "', '" & gün & "', 1, 0, 1)")
+                Dim giriş = Ekran.Formlar.Giriş
+                giriş.Show()
+                giriş.user.Text = "ahmet"
+                giriş.FaturaListesi.PerformClick()
+                Dim liste = Ekran.Formlar.SFaturaListe
+                Assert.Equal(60, liste.dgsfaturalist.Rows.Count)
+                Assert.Equal("1060", liste.dgsfaturalist.Rows(0).Cells(0).Value)
+
+                ekran.Pencere(AddressOf ekran.Yazdır)
+                Ekran.Tıkla(liste.YAZDIR)
+                Assert.Contains("0902", ekran.Sayfa)
+                Assert.Contains("1060", ekran.Sayfa)
+                Assert.Contains("7.407.407,80", ekran.Sayfa)
+            End Sub)
+    End Sub
+
 End Class
