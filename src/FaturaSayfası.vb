@@ -9,7 +9,7 @@ Module FaturaSayfası
     Sub Çiz(ByVal fatura As Form, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         Dim kutu = Function(ad As String) fatura.Controls.Find(ad, True)(0).Text
         ' Amounts are drawn with two decimals; an empty box stays empty.
-        Dim tutar = Function(değer As Object) If(değer.ToString = "", "", CSng(değer).ToString("N2"))
+        Dim tutar = Function(değer As Object) If(değer.ToString = "", "", CDbl(değer).ToString("N2"))
         Dim kl As String = "Tahoma"
         Dim yazı As New Font(kl, 10, FontStyle.Regular)
         Dim siyah As New SolidBrush(Color.Black)

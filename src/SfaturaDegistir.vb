@@ -84,9 +84,9 @@ Partial Public Class SfaturaDegistir
                 BKdv1_ = myTbl5.Rows(0).ItemArray(0).ToString * 0.01
             End If
             BKdv1.Text = BKdv1_
-            ' Round-tripping through Single and "N2" shows two decimals with group separators, for
+            ' Round-tripping through Double and "N2" shows two decimals with group separators, for
             ' example 1234.5 becomes "1,234.50".
-            BKdv1.Text = CSng(BKdv1.Text).ToString("N2")
+            BKdv1.Text = CDbl(BKdv1.Text).ToString("N2")
 
             Dim da6 As New System.Data.OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ", conn)
             da6.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -100,7 +100,7 @@ Partial Public Class SfaturaDegistir
                 BKdv8_ = (myTbl6.Rows(0).ItemArray(0).ToString * 0.08)
             End If
             BKdv8.Text = BKdv8_
-            BKdv8.Text = CSng(BKdv8.Text).ToString("N2")
+            BKdv8.Text = CDbl(BKdv8.Text).ToString("N2")
 
             Dim da7 As New System.Data.OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ", conn)
             da7.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -115,7 +115,7 @@ Partial Public Class SfaturaDegistir
                 BKdv18_ = (myTbl7.Rows(0).ItemArray(0).ToString * 0.18)
             End If
             BKdv18.Text = BKdv18_
-            BKdv18.Text = CSng(BKdv18.Text).ToString("N2")
+            BKdv18.Text = CDbl(BKdv18.Text).ToString("N2")
 
 
         End If
@@ -177,6 +177,7 @@ Partial Public Class SfaturaDegistir
                 BVergiDairesi.Text = ""
                 BVergiNumarası.Text = ""
                 BUygulanacakFiyat.Text = ""
+                BVadeGün.Text = ""
                 BCariKodu.Select()
             Else
 
@@ -241,8 +242,8 @@ Partial Public Class SfaturaDegistir
     End Sub
     Private Sub BToplam_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Writing Text here raises TextChanged again, but the formatted value parses back to the
-        ' same text, so it stops after one pass. Empty or non-numeric text makes CSng throw.
-        BToplam.Text = CSng(BToplam.Text).ToString("N2")
+        ' same text, so it stops after one pass. Empty or non-numeric text makes CDbl throw.
+        BToplam.Text = CDbl(BToplam.Text).ToString("N2")
     End Sub
 
     ''' <summary>
@@ -277,7 +278,7 @@ Partial Public Class SfaturaDegistir
 
     End Function
     Private Sub BKDV_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        BKDV.Text = CSng(BKDV.Text).ToString("N2")
+        BKDV.Text = CDbl(BKDV.Text).ToString("N2")
 
 
     End Sub

@@ -225,7 +225,7 @@ Partial Public Class SfaturaEkle
             BKdv1.Text = top4
 
             ' Rounds the display to two decimals with group separators.
-            BKdv1.Text = CType(BKdv1.Text, Single).ToString("N2")
+            BKdv1.Text = CType(BKdv1.Text, Double).ToString("N2")
 
             Dim da5 As OleDbDataAdapter
             da5 = New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=?" & " and HKDVOranı='08'" & " and HUser=?  ", cn1)
@@ -241,7 +241,7 @@ Partial Public Class SfaturaEkle
                 top5 = dt5.Rows(0).ItemArray(0).ToString * 0.08
             End If
             BKdv8.Text = top5
-            BKdv8.Text = CType(BKdv8.Text, Single).ToString("N2")
+            BKdv8.Text = CType(BKdv8.Text, Double).ToString("N2")
 
             Dim da6 As OleDbDataAdapter
             da6 = New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=?" & " and HKDVOranı='18'" & " and HUser=? ", cn1)
@@ -258,7 +258,7 @@ Partial Public Class SfaturaEkle
 
             End If
             BKdv18.Text = top6
-            BKdv18.Text = CType(BKdv18.Text, Single).ToString("N2")
+            BKdv18.Text = CType(BKdv18.Text, Double).ToString("N2")
 
             ' Gross total minus net total gives the VAT summed over all lines.
             BKDV.Text = BYekün.Text - BToplam.Text

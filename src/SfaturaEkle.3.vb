@@ -127,7 +127,7 @@ Partial Public Class SfaturaEkle
             kdv = HKdvOranı.Text
             kdv = kdv / 100 + 1
             HFiyat.Text = fiyat / kdv
-            HFiyat.Text = CSng(HFiyat.Text).ToString("N2")
+            HFiyat.Text = CDbl(HFiyat.Text).ToString("N2")
             HFiyat.SelectAll()
         End If
     End Sub
@@ -148,8 +148,8 @@ Partial Public Class SfaturaEkle
         End If
         HTutar.Text = HFiyat.Text * HMiktar.Text
         ' Prices keep four decimals and totals two.
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
 
     Private Sub HFiyat_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles HFiyat.MouseClick
@@ -188,8 +188,8 @@ Partial Public Class SfaturaEkle
             HTutar.Text = HFiyat.Text * HMiktar.Text
         End If
 
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
 
     Private Sub HMiktar_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles HMiktar.MouseClick
@@ -197,7 +197,8 @@ Partial Public Class SfaturaEkle
     End Sub
 
     Private Sub HMiktar_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HMiktar.TextChanged
-        If HMiktar.Text = "" Then
+        ' As in the price box, an empty box or a lone comma is reset to "0".
+        If HMiktar.Text = "" Or HMiktar.Text = "," Then
             HMiktar.Text = "0"
             HMiktar.SelectAll()
         Else
@@ -223,7 +224,7 @@ Partial Public Class SfaturaEkle
             kdv = HKdvOranı.Text
             kdv = kdv / 100 + 1
             HTutar.Text = tutar / kdv
-            HTutar.Text = CSng(HTutar.Text).ToString("N2")
+            HTutar.Text = CDbl(HTutar.Text).ToString("N2")
             HTutar.SelectAll()
         End If
     End Sub
@@ -238,7 +239,7 @@ Partial Public Class SfaturaEkle
         ' The expected total is quantity × price rounded to two decimals and compared as text. A
         ' total typed without both decimals therefore counts as changed.
         Dim hesaphata As String = HMiktar.Text * HFiyat.Text
-        hesaphata = CSng(hesaphata).ToString("N2")
+        hesaphata = CDbl(hesaphata).ToString("N2")
         If hesaphata = HTutar.Text Then
 
         Else
@@ -248,8 +249,8 @@ Partial Public Class SfaturaEkle
                 ' 3,3333. A quantity of "0" skips the division and leaves the price unchanged.
                 HFiyat.Text = HTutar.Text / HMiktar.Text
             End If
-            HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-            HTutar.Text = CSng(HTutar.Text).ToString("N2")
+            HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+            HTutar.Text = CDbl(HTutar.Text).ToString("N2")
         End If
     End Sub
 
@@ -269,8 +270,8 @@ Partial Public Class SfaturaEkle
     Private Sub BGün_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles BGün.KeyDown
         If e.KeyValue = 13 Then
             ' Only the range 1–31 is checked. The day is not compared with the length of the
-            ' month.
-            If BGün.Text >= 32 Or BGün.Text <= 0 Then
+            ' month. Val reads an empty box as 0.
+            If Val(BGün.Text) >= 32 Or Val(BGün.Text) <= 0 Then
                 MsgBox("Gün en fazla 31 olabilir")
                 BGün.Select()
                 Exit Sub
@@ -287,7 +288,7 @@ Partial Public Class SfaturaEkle
 
     Private Sub BGün_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BGün.Leave
         Dim degiskenGün As Integer
-        degiskenGün = BGün.Text
+        degiskenGün = Val(BGün.Text)
         BGün.Text = Format(degiskenGün, "00")
     End Sub
 
@@ -298,7 +299,7 @@ Partial Public Class SfaturaEkle
     Private Sub BAy_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles BAy.KeyDown
         If e.KeyValue = 13 Then
             ' The month must be 1–12.
-            If BAy.Text >= 13 Or BAy.Text <= 0 Then
+            If Val(BAy.Text) >= 13 Or Val(BAy.Text) <= 0 Then
                 MsgBox("Ay en fazla 12 olabilir")
                 BAy.Select()
                 Exit Sub
@@ -315,7 +316,7 @@ Partial Public Class SfaturaEkle
 
     Private Sub BAy_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BAy.Leave
         Dim degiskenBay As Integer
-        degiskenBay = BAy.Text
+        degiskenBay = Val(BAy.Text)
         BAy.Text = Format(degiskenBay, "00")
 
         ' If the file is missing, the form closes. If its content differs from the fixed value,
@@ -390,7 +391,7 @@ Partial Public Class SfaturaEkle
                 MsgBox(HStokKodu.Text & " Kodlu stok kartı bulunamadı.")
                 HStokKodu.Text = ""
                 HStokAdı.Text = ""
-                HKdvOranı.Text = ""
+                HKdvOranı.Text = "00"
                 HBirim.Text = ""
                 HFiyat.Text = "0"
                 HStokKodu.Select()

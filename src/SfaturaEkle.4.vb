@@ -48,6 +48,7 @@ Partial Public Class SfaturaEkle
                 BVergiDairesi.Text = ""
                 BVergiNumarası.Text = ""
                 BUygulanacakFiyat.Text = ""
+                BVadeGün.Text = ""
                 BCariKodu.Select()
                 Exit Sub
             End If

@@ -11,21 +11,21 @@ Partial Public Class SfaturaEkle
     Private Sub BToplam_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BToplam.TextChanged
         ' Writing Text raises TextChanged again. It stops because an N2 string formats to the same
         ' text, so the second write changes nothing.
-        BToplam.Text = Format(CSng(BToplam.Text), "N2")
+        BToplam.Text = Format(CDbl(BToplam.Text), "N2")
     End Sub
 
     Private Sub BYekün_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BYekün.TextChanged
         ' The Mid offsets below assume this N2 layout: two decimals and a one-character group
         ' separator from 1000 up. Example: 1234.5 becomes "1,234.50", so con joins positions 1 and
         ' 3 to 5 into "1234" and kurus takes positions 7 and 8, "50".
-        BYekün.Text = Format(CSng(BYekün.Text), "N2")
+        BYekün.Text = Format(CDbl(BYekün.Text), "N2")
 
         Dim tutar As String = BYekün.Text
         Dim kurus As String
         Dim con As String = "0"
 
-        ' tutar is text; these numeric comparisons convert it to a number each time. Amounts of
-        ' 100000 or more match no range and leave con and kurus at "0".
+        ' tutar is text; these numeric comparisons convert it to a number each time. Each range
+        ' starts at its power of ten, so 9,50 is read as one digit and 99,50 as two.
         If tutar = 0 Then
             con = "0"
         End If
@@ -33,19 +33,19 @@ Partial Public Class SfaturaEkle
             con = Mid(tutar, 1, 1)
         End If
 
-        If tutar < 100 And tutar > 9 Then
+        If tutar < 100 And tutar >= 10 Then
             con = Mid(tutar, 1, 2)
         End If
 
-        If tutar < 1000 And tutar > 99 Then
+        If tutar < 1000 And tutar >= 100 Then
             con = Mid(tutar, 1, 3)
         End If
 
-        If tutar < 10000 And tutar > 999 Then
+        If tutar < 10000 And tutar >= 1000 Then
             con = Mid(tutar, 1, 1) & Mid(tutar, 3, 3)
         End If
 
-        If tutar < 100000 And tutar > 9999 Then
+        If tutar < 100000 And tutar >= 10000 Then
             con = Mid(tutar, 1, 2) & Mid(tutar, 4, 3)
         End If
 
@@ -58,20 +58,26 @@ Partial Public Class SfaturaEkle
             kurus = Mid(tutar, 3, 2)
         End If
 
-        If tutar < 100 And tutar > 9 Then
+        If tutar < 100 And tutar >= 10 Then
             kurus = Mid(tutar, 4, 2)
         End If
 
-        If tutar < 1000 And tutar > 99 Then
+        If tutar < 1000 And tutar >= 100 Then
             kurus = Mid(tutar, 5, 2)
         End If
 
-        If tutar < 10000 And tutar > 999 Then
+        If tutar < 10000 And tutar >= 1000 Then
             kurus = Mid(tutar, 7, 2)
         End If
 
-        If tutar < 100000 And tutar > 9999 Then
+        If tutar < 100000 And tutar >= 10000 Then
             kurus = Mid(tutar, 8, 2)
+        End If
+
+        ' From 100000 up, the lira are the whole part and the kuruş its last two digits.
+        If tutar >= 100000 Then
+            con = Fix(tutar)
+            kurus = Mid(tutar, Len(tutar) - 1, 2)
         End If
         ' Lira and kuruş are spelled separately and joined without spaces. Example: 123.45 gives
         ' "YüzYirmiÜçTLKırkBeşKr".
@@ -163,7 +169,7 @@ Partial Public Class SfaturaEkle
     End Function
 
     Private Sub BKDV_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BKDV.TextChanged
-        BKDV.Text = Format(CSng(BKDV.Text), "N2")
+        BKDV.Text = Format(CDbl(BKDV.Text), "N2")
     End Sub
 
 
@@ -174,6 +180,8 @@ Partial Public Class SfaturaEkle
     End Sub
 
     Private Sub dg1_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg1.CellContentClick
+        ' Row index -1 is the column header, which holds no line.
+        If e.RowIndex < 0 Then Exit Sub
         ' Column positions follow the designer's column order: Column6 (HMiktar) stands at 4 and
         ' Column5 (HBirim) at 5. Column 9 holds the line number that SİL_Click uses to delete.
         HStokKodu.Text = dg1.Item(1, e.RowIndex).Value
@@ -228,8 +236,9 @@ Partial Public Class SfaturaEkle
             Adaptercm.Fill(TabloCM)
             BağlantıCm.Close()
             Dim tum As Double = 0
-            ' The sum comes back as text and becomes a number through this assignment.
-            tum = TabloCM.Rows(0).ItemArray(0).ToString
+            ' The sum comes back as text and becomes a number through this assignment. With no
+            ' saved lines it is NULL, read as empty text, and the total stays 0.
+            If TabloCM.Rows(0).ItemArray(0).ToString <> "" Then tum = TabloCM.Rows(0).ItemArray(0).ToString
             BToplam.Text = tum
 
             Dim Adaptercma As OleDbDataAdapter = New OleDbDataAdapter("SELECT SUM (HKdvliTutar) FROM SFATURAH where HBelgeNo=?  ", BağlantıCm)
@@ -241,7 +250,7 @@ Partial Public Class SfaturaEkle
             Adaptercma.Fill(TabloCMa)
             BağlantıCm.Close()
             Dim tuma As Double = 0
-            tuma = TabloCMa.Rows(0).ItemArray(0).ToString
+            If TabloCMa.Rows(0).ItemArray(0).ToString <> "" Then tuma = TabloCMa.Rows(0).ItemArray(0).ToString
             ' Setting BYekün also runs BYekün_TextChanged, which refreshes the amount in words.
             BYekün.Text = tuma
 
@@ -259,12 +268,12 @@ Partial Public Class SfaturaEkle
             Adaptercm.Fill(TabloCM)
             BağlantıCm.Close()
             Dim tum As Double = 0
-            tum = TabloCM.Rows(0).ItemArray(0).ToString
+            If TabloCM.Rows(0).ItemArray(0).ToString <> "" Then tum = TabloCM.Rows(0).ItemArray(0).ToString
             BToplam.Text = tum
 
             ' Example: subtotal 1000 and discount 50 give a net total of 950.
             BNetToplam.Text = BToplam.Text - Bİskonto.Text
-            BNetToplam.Text = Format(CSng(BNetToplam.Text), "N2")
+            BNetToplam.Text = Format(CDbl(BNetToplam.Text), "N2")
 
             Dim Adaptercma As OleDbDataAdapter = New OleDbDataAdapter("SELECT SUM (HKdvliTutar) FROM SFATURAH where HBelgeNo=?  ", BağlantıCm)
             Adaptercma.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -275,7 +284,7 @@ Partial Public Class SfaturaEkle
             Adaptercma.Fill(TabloCMa)
             BağlantıCm.Close()
             Dim tuma As Double = 0
-            tuma = TabloCMa.Rows(0).ItemArray(0).ToString
+            If TabloCMa.Rows(0).ItemArray(0).ToString <> "" Then tuma = TabloCMa.Rows(0).ItemArray(0).ToString
             BYekün.Text = tuma
 
             ' Rate codes are stored as two-character text, so only '01', '08' and '18' get a box;
@@ -296,7 +305,7 @@ Partial Public Class SfaturaEkle
                 tum1 = TabloCM1.Rows(0).ItemArray(0).ToString * 0.01
             End If
             BKdv1.Text = tum1
-            BKdv1.Text = Format(CSng(BKdv1.Text), "N2")
+            BKdv1.Text = Format(CDbl(BKdv1.Text), "N2")
 
             Dim Adaptercm8 As OleDbDataAdapter = New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ", BağlantıCm)
             Adaptercm8.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -312,7 +321,7 @@ Partial Public Class SfaturaEkle
                 tum8 = TabloCM8.Rows(0).ItemArray(0).ToString * 0.08
             End If
             BKdv8.Text = tum8
-            BKdv8.Text = Format(CSng(BKdv8.Text), "N2")
+            BKdv8.Text = Format(CDbl(BKdv8.Text), "N2")
 
             Dim Adaptercm18 As OleDbDataAdapter = New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ", BağlantıCm)
             Adaptercm18.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -328,7 +337,7 @@ Partial Public Class SfaturaEkle
                 tum18 = TabloCM18.Rows(0).ItemArray(0).ToString * 0.18
             End If
             BKdv18.Text = tum18
-            BKdv18.Text = Format(CSng(BKdv18.Text), "N2")
+            BKdv18.Text = Format(CDbl(BKdv18.Text), "N2")
 
             BKDV.Text = BYekün.Text - BToplam.Text
             BYekün.Text = tuma - Bİskonto.Text
@@ -392,7 +401,7 @@ Partial Public Class SfaturaEkle
             Exit Sub
         End If
         If IT.Text = "" Then IT.Text = 0
-        IT.Text = Format(CSng(IT.Text), "N2")
+        IT.Text = Format(CDbl(IT.Text), "N2")
         ' Writing the discount here triggers the full total recalculation in Bİskonto_TextChanged.
         Bİskonto.Text = IT.Text
     End Sub
@@ -471,9 +480,15 @@ Partial Public Class SfaturaEkle
         EKLE.Text = "+ EKLE"
         SİL.Visible = False
 
-        ' When no lines are left, the method stops here and leaves the totals unchanged.
+        ' When no lines are left, the totals go back to zero and the method stops here.
         Dim bosmu As Double = dg1.Rows.Count
         If bosmu = 0 Or bosmu = -1 Then
+            BToplam.Text = 0
+            BYekün.Text = 0
+            BKDV.Text = 0
+            BKdv1.Text = 0
+            BKdv8.Text = 0
+            BKdv18.Text = 0
             MsgBox("satır boş")
             Exit Sub
         End If
@@ -524,7 +539,7 @@ Partial Public Class SfaturaEkle
             tum1 = TabloCM1.Rows(0).ItemArray(0).ToString * 0.01
         End If
         BKdv1.Text = tum1
-        BKdv1.Text = Format(CSng(BKdv1.Text), "N2")
+        BKdv1.Text = Format(CDbl(BKdv1.Text), "N2")
 
         Dim Adaptercm8 As OleDbDataAdapter = New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' and HUser=? ", Bağlantı)
         Adaptercm8.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -542,7 +557,7 @@ Partial Public Class SfaturaEkle
             tum8 = TabloCM8.Rows(0).ItemArray(0).ToString * 0.08
         End If
         BKdv8.Text = tum8
-        BKdv8.Text = Format(CSng(BKdv8.Text), "N2")
+        BKdv8.Text = Format(CDbl(BKdv8.Text), "N2")
 
         Dim Adaptercm18 As OleDbDataAdapter = New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' and HUser=? ", Bağlantı)
         Adaptercm18.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -560,7 +575,7 @@ Partial Public Class SfaturaEkle
             tum18 = TabloCM18.Rows(0).ItemArray(0).ToString * 0.18
         End If
         BKdv18.Text = tum18
-        BKdv18.Text = Format(CSng(BKdv18.Text), "N2")
+        BKdv18.Text = Format(CDbl(BKdv18.Text), "N2")
 
 
 
@@ -572,7 +587,7 @@ Partial Public Class SfaturaEkle
     End Sub
 
     Private Sub Stok_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Stok.TextChanged
-        Stok.Text = Format(CSng(Stok.Text), "N2")
+        Stok.Text = Format(CDbl(Stok.Text), "N2")
     End Sub
 
 End Class

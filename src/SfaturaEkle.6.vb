@@ -167,11 +167,11 @@ Partial Public Class SfaturaEkle
         Dim FATURA_ONLİNE_AKTARMADA_BUNU_KULLAN As String
         Dim Komut As String
 
-        ' The second argument True opens in append mode. If a FATURA.TXT is left from an earlier
-        ' run, the new lines are added after its content. windows-1254 is the single-byte Turkish
+        ' The second argument False overwrites a FATURA.TXT left from an earlier run, so only this
+        ' record is imported. windows-1254 is the single-byte Turkish
         ' code page, so for characters it contains, one character is one byte and widths hold in
         ' bytes too.
-        Dim Dosya As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(".\FATURA.TXT", True, System.Text.Encoding.GetEncoding("windows-1254"))
+        Dim Dosya As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(".\FATURA.TXT", False, System.Text.Encoding.GetEncoding("windows-1254"))
 
         'ALAN UZUNLUKLARI
         Uzunluk1 = 1
@@ -312,7 +312,7 @@ Partial Public Class SfaturaEkle
         Alan56 = "               0.00"
         Alan57 = ""
         Alan58 = ""
-        Alan59 = "0.0"
+        Alan59 = " 0.0"
         Alan60 = ""
         Alan61 = "E"
         Alan62 = ""
@@ -384,6 +384,17 @@ Partial Public Class SfaturaEkle
         Alan35 &= Space(Uzunluk35 - Alan35.Length)
         Alan57 &= Space(Uzunluk57 - Alan57.Length)
         Alan64 &= Space(Uzunluk64 - Alan64.Length)
+        Alan58 &= Space(Uzunluk58 - Alan58.Length)
+        Alan60 &= Space(Uzunluk60 - Alan60.Length)
+        Alan62 &= Space(Uzunluk62 - Alan62.Length)
+        Alan63 &= Space(Uzunluk63 - Alan63.Length)
+        Alan65 &= Space(Uzunluk65 - Alan65.Length)
+        Alan68 &= Space(Uzunluk68 - Alan68.Length)
+        Alan70 &= Space(Uzunluk70 - Alan70.Length)
+        Alan71 &= Space(Uzunluk71 - Alan71.Length)
+        Alan73 &= Space(Uzunluk73 - Alan73.Length)
+        Alan74 &= Space(Uzunluk74 - Alan74.Length)
+        Alan75 &= Space(Uzunluk75 - Alan75.Length)
 
         ' This line comes before the record, so the file holds two lines and the record is the
         ' second.
@@ -419,10 +430,10 @@ Partial Public Class SfaturaEkle
         ' The argument containing FTR17001.txt names the file just moved; Windows compares paths
         ' without regard to case. The last argument is the same DATATS17 folder.
         Komut = DSOFTUN_FATURA_DRM_DOSYASINI_GİRDİĞİ_DİZİN & "\Dsoftw " & DSOFTUN_FATURA_DRM_DOSYASINI_GİRDİĞİ_DİZİN & "\onln16ft 16" & FATURA_YILI & FATURA_GONDERILDIGI_SIRA & "FE000099990000000099999999SFTR" & FATURA_YILI & FATURA_GONDERILDIGI_SIRA & ".txt 0000000000000000 ZZZZZZZZZZZZZZZZ " & FATURA_ONLİNE_AKTARMADA_BUNU_KULLAN
-        ' Wait is False, so Shell returns as soon as the process has started, and the steps below
-        ' run without waiting for the import. If the program is not found, Shell throws and the
-        ' moved file stays in the data folder.
-        Shell(Komut, AppWinStyle.NormalFocus, False, -1)
+        ' Wait is True, so Shell returns once the import has ended, and only then is the file
+        ' removed. If the program is not found, Shell throws and the moved file stays in the data
+        ' folder.
+        Shell(Komut, AppWinStyle.NormalFocus, True, -1)
 
         ' Removing the moved file lets the next run's MoveFile succeed on the same fixed name.
         If My.Computer.FileSystem.FileExists(DSOFTUN_FATURA_DRM_DOSYASINI_GİRDİĞİ_DİZİN & "\DATATS" & FATURA_YILI & "\FTR" & FATURA_YILI & FATURA_GONDERILDIGI_SIRA & ".TXT") Then
@@ -430,7 +441,7 @@ Partial Public Class SfaturaEkle
         End If
         If My.Computer.FileSystem.FileExists(".\FATURA.TXT") Then My.Computer.FileSystem.DeleteFile(".\FATURA.TXT")
 
-        ' Reached once the import process has been started; nothing here checks its outcome.
+        ' Reached once the import process has ended; nothing here checks its outcome.
         MsgBox(" Aktarım Tamamlandı.", MsgBoxStyle.Information, "Datasoft'a Aktar")
     End Sub
 
@@ -536,7 +547,7 @@ Partial Public Class SfaturaEkle
     End Sub
 
     Private Sub K11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles K11.Click
-        Dim Tutar As Single
+        Dim Tutar As Double
         ' The label text set by FiyatDeg or MiktarDeg decides which box gets the keypad value.
         ' These strings must match those handlers exactly, or the value is dropped.
         If Klavye_Stok_Not1.Text = "Klavye Miktar" Then
@@ -563,8 +574,7 @@ Partial Public Class SfaturaEkle
 
             Tutar = HFiyat.Text
             ' The price is shown with four decimals and the amount with two, both with group
-            ' separators. For example, 1234.5 becomes "1.234,5000" under a Turkish culture. Single
-            ' keeps about 7 significant digits, so large values are rounded before formatting.
+            ' separators. For example, 1234.5 becomes "1.234,5000" under a Turkish culture.
             HFiyat.Text = Tutar.ToString("N4")
             Tutar = HTutar.Text
             HTutar.Text = Tutar.ToString("N2")
@@ -720,11 +730,11 @@ Partial Public Class SfaturaEkle
         ' written to Bİskonto, whose text fills the 19-wide discount field of the record.
         If IT.Text = 0 Then
             IT.Text = 0
-            IT.Text = CSng(IT.Text).ToString("N2")
+            IT.Text = CDbl(IT.Text).ToString("N2")
 
             Bİskonto.Text = IT.Text   'fatura formundaki dataya ekliyoruz.
         Else
-            IT.Text = CSng(IT.Text).ToString("N2")
+            IT.Text = CDbl(IT.Text).ToString("N2")
             Bİskonto.Text = IT.Text   'fatura formundaki dataya ekliyoruz.
         End If
     End Sub

@@ -152,6 +152,14 @@ Public Class SfaturaEkleTestleri
                 Assert.Equal(1, ekran.Sql("select * from SFATURAH").Rows.Count)
                 Assert.Equal("1.650,00", fatura.BToplam.Text)
                 Assert.Equal("0,00", fatura.BKdv8.Text)
+
+                ' Deleting the last line zeroes the totals.
+                Ekran.Hücre(fatura.dg1, "CellContentClick", 2, 0)
+                ekran.Soru(MsgBoxResult.Yes)
+                Ekran.Tıkla(fatura.SİL)
+                Assert.Equal(0, ekran.Sql("select * from SFATURAH").Rows.Count)
+                Assert.Equal({"0,00", "0,00", "0,00"}, {fatura.BToplam.Text, fatura.BKDV.Text, fatura.BYekün.Text})
+                Assert.Equal("satır boş", ekran.Mesajlar.Last())
             End Sub)
     End Sub
 
@@ -193,6 +201,51 @@ Public Class SfaturaEkleTestleri
                                   "BinDörtYüzSeksenBirTLSeksenBeşKr"}
                     Assert.Contains(yazı, sayfa)
                 Next
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Tutarlar_kuruşuna_kadar_tutulur_ve_her_büyüklükte_yazıya_çevrilir()
+        Ekran.Çalıştır(
+            Sub(ekran)
+                Kartlar(ekran)
+                ekran.Sql("insert into STOK (StokKodu, Stokİsmi, Birim, KDVOranı, Fiyat1) values ('S3', 'TUZ', 'AD', '00', 9.5), ('S4', 'ALTIN', 'GR', '00', 12345.6789)")
+                Dim fatura = YeniFatura(ekran)
+                Satır(fatura, "S3", "1")
+                Assert.Equal("DokuzTLElliKr", fatura.yyekün.Text)
+
+                Satır(fatura, "S4", "100")
+                Assert.Equal({12345.6789, 1234567.89}, ekran.Sql("select HFiyat, HTutar from SFATURAH where HStokKodu = 'S4'").Rows(0).ItemArray)
+                Assert.Equal("1.234.577,39", fatura.BYekün.Text)
+                Assert.Equal("BirMilyonİkiYüzOtuzDörtBinBeşYüzYetmişYediTLOtuzDokuzKr", fatura.yyekün.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Boş_gün_ay_ve_miktar_ile_satırsız_iskonto_formu_düşürmez()
+        Ekran.Çalıştır(
+            Sub(ekran)
+                Kartlar(ekran)
+                Dim fatura = YeniFatura(ekran)
+                ' No lines yet: a discount of 0 from its keypad.
+                Ekran.Göster(fatura.İskontoDeg)
+                fatura.İskontoDeg.Checked = True
+                fatura.KK10.PerformClick()
+                fatura.KKOK.PerformClick()
+                Ekran.Göster(fatura.KAYDET)
+                Assert.Equal({"0,00", "0,00"}, {fatura.BToplam.Text, fatura.BYekün.Text})
+
+                fatura.HMiktar.Text = ","
+                Assert.Equal("0", fatura.HMiktar.Text)
+
+                fatura.BGün.Text = ""
+                Ekran.Tuş(fatura.BGün, Keys.Enter)
+                fatura.BAy.Text = ""
+                Ekran.Tuş(fatura.BAy, Keys.Enter)
+                Assert.Equal("00", fatura.BGün.Text)
+                ' Leaving the month runs the licence check, which finds no licence file here.
+                Ekran.Göster(fatura.BBelgeNo)
+                Assert.Equal({"Gün en fazla 31 olabilir", "Ay en fazla 12 olabilir", "Lisans hatası : Lisans dosyası bulunamadı."}, ekran.Mesajlar)
             End Sub)
     End Sub
 
