@@ -69,7 +69,7 @@ Public Class FaturaNoDeg
             kmt.Connection = cnn
 
             ' The four updates are one transaction: if one of them fails, closing the connection
-            ' rolls back the others, so no table is left with the old number.
+            ' rolls back the others, so all the tables keep the old number together.
             kmt.Transaction = cnn.BeginTransaction()
             Try
                 kmt.CommandText = "UPDATE SFATURAB SET [BBelgeNo]=? where BBelgeNo= ?"
@@ -156,7 +156,7 @@ Public Class FaturaNoDeg
             kmt.Connection = cnn
 
             ' The four updates are one transaction: if one of them fails, closing the connection
-            ' rolls back the others, so no table is left with the old number.
+            ' rolls back the others, so all the tables keep the old number together.
             kmt.Transaction = cnn.BeginTransaction()
             Try
                 kmt.CommandText = "UPDATE AFATURAB SET [BBelgeNo]=? where BBelgeNo= ?"
