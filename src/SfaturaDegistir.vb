@@ -215,8 +215,8 @@ Partial Public Class SfaturaDegistir
         Dim komut As New System.Data.OleDb.OleDbCommand
         conn.Open()
         komut.Connection = conn
-        ' The header is deleted first, then the lines, each as its own command, both matched on
-        ' the number in BBelgeNo.
+        ' The header is deleted first, then the lines and the entries, each as its own command, all
+        ' matched on the number in BBelgeNo.
         komut.CommandText = "delete * from SFATURAB where BBelgeNo=?"
         komut.Parameters.AddWithValue("?", BBelgeNo.Text)
         komut.ExecuteNonQuery()
@@ -227,6 +227,14 @@ Partial Public Class SfaturaDegistir
         komut1.Connection = conn
         komut1.CommandText = "delete * from SFATURAH where HBelgeNo=?"
         komut1.Parameters.AddWithValue("?", BBelgeNo.Text)
+        komut1.ExecuteNonQuery()
+        conn.Close()
+        conn.Open()
+        ' komut1 keeps its parameter, the same number: the customer's ledger entry and the stock
+        ' movements that KAYDET wrote for the invoice go with it.
+        komut1.CommandText = "delete * from FIS_CARI where BelgeNo=? and BelgeTürü='SFATURA'"
+        komut1.ExecuteNonQuery()
+        komut1.CommandText = "delete * from FIS_STOK where BelgeNo=? and BelgeTürü='SFATURA'"
         komut1.ExecuteNonQuery()
         conn.Close()
         ' The list is closed and opened again, so that it loads without the cancelled invoice.

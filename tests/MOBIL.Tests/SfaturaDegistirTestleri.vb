@@ -37,6 +37,8 @@ Public Class SfaturaDegistirTestleri
     Public Sub İPTAL_iki_evetle_faturayı_siler_hayırla_bırakır()
         Ekran.Çalıştır(
             Sub(ekran)
+                ekran.Sql("insert into FIS_CARI (CariKodu, BelgeNo, BelgeTürü, Borç) values ('C1', '0000000777', 'SFATURA', 1290)")
+                ekran.Sql("insert into FIS_STOK (StokKodu, Çıkan, BelgeNo, BelgeTürü) values ('S1', 2, '0000000777', 'SFATURA'), ('S1', 5, '0000000777', 'AFATURA')")
                 Dim fatura = Aç(ekran)
                 ekran.Soru(MsgBoxResult.Yes, MsgBoxResult.No)
                 Ekran.Tıkla(fatura.İPTALET)
@@ -47,6 +49,8 @@ Public Class SfaturaDegistirTestleri
                 Ekran.Tıkla(fatura.İPTALET)
                 Assert.Equal(0, ekran.Sql("select * from SFATURAB").Rows.Count)
                 Assert.Equal(0, ekran.Sql("select * from SFATURAH").Rows.Count)
+                Assert.Equal(0, ekran.Sql("select * from FIS_CARI").Rows.Count)
+                Assert.Equal("AFATURA", ekran.Sql("select BelgeTürü from FIS_STOK").Rows.Cast(Of DataRow).Single()(0))
                 Assert.True(fatura.IsDisposed)
                 Dim liste = Ekran.Formlar.SFaturaListe
                 Assert.True(liste.Visible)
