@@ -303,7 +303,7 @@ Public Class Guncelle
                         kdvorani = Trim(kdvorani)
                         ' The export writes decimals with a dot, and they are stored as text with a
                         ' comma. For example, "18.00" becomes "18,00". The same applies to the five
-                        ' prices below.
+                        ' prices and the quantity on hand below.
                         kdvorani = kdvorani.Replace(".", ",")
                         kdvtipi = Trim(kdvtipi)
                         fiyat1 = Trim(fiyat1)
@@ -318,6 +318,7 @@ Public Class Guncelle
                         fiyat5 = fiyat5.Replace(".", ",")
                         barkodu = Trim(barkodu)
                         mevcut = Trim(mevcut)
+                        mevcut = mevcut.Replace(".", ",")
                         ' After the last line ReadLine gives Nothing, which compares equal to "" here.
                         ' End of file, or any line with a blank code, therefore ends both the import
                         ' and the method. The message after Next is reached only when all 9999 lines

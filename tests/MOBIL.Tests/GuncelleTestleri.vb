@@ -42,7 +42,7 @@ Public Class GuncelleTestleri
             Sub(ekran)
                 ekran.Sql("insert into STOK (StokKodu, Stokİsmi) values ('ESKİ', 'ESKİ STOK')")
                 Dim güncelle = Güncelleme(ekran, "STD",
-                    Kayıt(1, "S1", 16, "01", 20, "GIDA", 50, "ŞEKER İNCE ÇUVAL", 100, "KG", 134, "18", 138, "1", 171, "25",
+                    Kayıt(1, "S1", 16, "01", 20, "GIDA", 50, "ŞEKER İNCE ÇUVAL", 100, "KG", 134, "18", 138, "1", 171, "25.50",
                           213, "12.50", 235, "13.75", 257, "1234.50", 279, "0.00", 301, "9.99", 481, "8690001"),
                     Kayıt(1, "S2", 50, "ÇAY", 100, "AD", 134, "8.00", 213, "3.10", 481, "8690002"))
                 ekran.Soru(MsgBoxResult.Yes)
@@ -52,7 +52,7 @@ Public Class GuncelleTestleri
                 Assert.Contains("onln16st 162601O0000000099999999HHSTD2601 000000000000000 zzzzzzzzzzzzzzz DATASOFT", Çağrı(ekran))
                 Dim stok = ekran.Sql("select * from STOK order by StokKodu")
                 Assert.Equal(2, stok.Rows.Count)
-                Assert.Equal({"S1", "01", "GIDA", "ŞEKER İNCE ÇUVAL", "KG", "18", "1", 12.5, 13.75, 1234.5, 0.0, "8690001", 9.99, 25.0}, stok.Rows(0).ItemArray)
+                Assert.Equal({"S1", "01", "GIDA", "ŞEKER İNCE ÇUVAL", "KG", "18", "1", 12.5, 13.75, 1234.5, 0.0, "8690001", 9.99, 25.5}, stok.Rows(0).ItemArray)
                 Assert.Equal({"S2", "ÇAY", 3.1}, {stok.Rows(1)("StokKodu"), stok.Rows(1)("Stokİsmi"), stok.Rows(1)("Fiyat1")})
             End Sub)
     End Sub
