@@ -228,8 +228,6 @@ Partial Public Class SfaturaDegistir
         komut1.CommandText = "delete * from SFATURAH where HBelgeNo=?"
         komut1.Parameters.AddWithValue("?", BBelgeNo.Text)
         komut1.ExecuteNonQuery()
-        conn.Close()
-        conn.Open()
         ' komut1 keeps its parameter, the same number: the customer's ledger entry and the stock
         ' movements that KAYDET wrote for the invoice go with it.
         komut1.CommandText = "delete * from FIS_CARI where BelgeNo=? and BelgeTürü='SFATURA'"
