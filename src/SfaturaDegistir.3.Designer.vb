@@ -1,4 +1,0 @@
-Partial Class SfaturaDegistir
-    Inherits System.Windows.Forms.Form
-
-End Class
