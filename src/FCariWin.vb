@@ -79,15 +79,15 @@ Public Class FCariWin
     Private Sub dgcari_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgcari.KeyDown
 
         'KAPAL ISLEMI
-        If e.KeyValue = 27 Then
+        If e.KeyValue = Keys.Escape Then
             Me.Close()
         End If
 
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Me.Close()
         End If
         'Ara islemine gönder göster
-        If e.KeyValue = 66 Then
+        If e.KeyValue = Keys.B Then
             'DİREKT ÜSTÜNE YAZ
             BulText.Select()
         End If
@@ -96,7 +96,7 @@ Public Class FCariWin
 
     Private Sub BulText_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BulText.KeyDown
         ' Enter in the search box also closes without a selection.
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
 
             Me.Close()
         End If

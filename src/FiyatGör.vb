@@ -11,7 +11,7 @@ Public Class FiyatGör
             FStokWİn.ShowDialog()
         End If
 
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             ' The same lookup as SfaturaEkle's stock code: one value matches the code or the
             ' barcode, and the columns are read by position.
             Dim baglanti As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")

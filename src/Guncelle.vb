@@ -66,8 +66,8 @@ Public Class Guncelle
                 ' path3 "C:\EXP" give C:\EXP\STD01A.TXT.
                 sonuc = depono & "\dsoftw " & depono & "\onln16st 16" & path & altdepo & "O0000000099999999HHSTD" & path & altdepo & " 000000000000000 zzzzzzzzzzzzzzz " & path3
                 ' Shell starts the export tool and waits for it to finish, so the output file is
-                ' complete when it is opened. The style value 1 is AppWinStyle.NormalFocus.
-                Shell(sonuc, 1, True)
+                ' complete when it is opened.
+                Shell(sonuc, AppWinStyle.NormalFocus, True)
                 MsgBox(" Stoklar Datasofttan Okundu.", MsgBoxStyle.Information, "Datasoft'a Aktar")
                 Dim asd As String
 
@@ -428,7 +428,7 @@ Public Class Guncelle
                 ' folder path3.
                 sonuc = depono & "\dsoftw " & depono & "\onln16cr 16" & path & altdepo & "O0000000099999999HHCRD" & path & altdepo & " 000000000000000 ZZZZZZZZZZZZZZZ " & path3
                 ' Shell waits for the tool to finish writing the CRD file.
-                Shell(sonuc, 1, True)
+                Shell(sonuc, AppWinStyle.NormalFocus, True)
                 MsgBox(" Cariler Datasofttan Okundu.", MsgBoxStyle.Information, "Datasoft'a Aktar")
                 Dim asd As String
                 Dim oread As System.IO.StreamReader
@@ -688,7 +688,7 @@ Public Class Guncelle
             ' match the name opened below.
             sonuc = depono & "\dsoftw " & depono & "\onln16bn 16" & path & altdepo & "BNO" & path & altdepo & ".TXT " & path3
             ' Shell waits for the tool to finish writing the BNO file.
-            Shell(sonuc, 1, True)
+            Shell(sonuc, AppWinStyle.NormalFocus, True)
             MsgBox(" Belge Nolar Datasofttan Okundu.", MsgBoxStyle.Information, "Datasoft'a Aktar")
             Dim asd As String
             Dim oread As System.IO.StreamReader

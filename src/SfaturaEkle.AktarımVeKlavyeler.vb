@@ -591,7 +591,7 @@ Partial Public Class SfaturaEkle
     Private Sub I_KeyDown1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles I.KeyDown
 
         'ENTER TUŞUNA BASINCA KONUMLANMASI İÇİN
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             IT.Select()
         End If
     End Sub

@@ -6,7 +6,7 @@ Partial Public Class SfaturaEkle
 
     Private Sub BBelgeNo_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles BBelgeNo.KeyDown
 
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
 
             ' Only an empty number or one of one to three spaces counts as blank here; KeyPress
             ' lets only digits and backspace be typed.
@@ -113,15 +113,15 @@ Partial Public Class SfaturaEkle
     End Sub
 
     Private Sub HFiyat_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HFiyat.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             HTutar.Select()
         End If
         Dim fiyat As Double
         Dim kdv As Double
-        ' KeyValue 68 is the D key. It removes VAT from the price: price / (1 + rate/100), e.g.
+        ' The D key removes VAT from the price: price / (1 + rate/100), e.g.
         ' 118 at rate 18 gives 118 / 1,18 = 100,00. KeyPress rejects the letter itself, so only
         ' the conversion takes effect.
-        If e.KeyValue = 68 Then
+        If e.KeyValue = Keys.D Then
 
             fiyat = HFiyat.Text
             kdv = HKdvOranı.Text
@@ -169,7 +169,7 @@ Partial Public Class SfaturaEkle
     End Sub
 
     Private Sub HMiktar_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles HMiktar.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             HFiyat.Select()
         End If
     End Sub
@@ -213,13 +213,13 @@ Partial Public Class SfaturaEkle
     End Sub
 
     Private Sub HTutar_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles HTutar.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             EKLE.Select()
         End If
         Dim tutar As Double
         Dim kdv As Double
         ' The same D-key VAT removal, applied to the line total.
-        If e.KeyValue = 68 Then
+        If e.KeyValue = Keys.D Then
             tutar = HTutar.Text
             kdv = HKdvOranı.Text
             kdv = kdv / 100 + 1
@@ -268,7 +268,7 @@ Partial Public Class SfaturaEkle
     End Sub
 
     Private Sub BGün_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles BGün.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             ' Only the range 1–31 is checked. The day is not compared with the length of the
             ' month. Val reads an empty box as 0.
             If Val(BGün.Text) >= 32 Or Val(BGün.Text) <= 0 Then
@@ -297,7 +297,7 @@ Partial Public Class SfaturaEkle
     End Sub
 
     Private Sub BAy_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles BAy.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             ' The month must be 1–12.
             If Val(BAy.Text) >= 13 Or Val(BAy.Text) <= 0 Then
                 MsgBox("Ay en fazla 12 olabilir")
@@ -363,7 +363,7 @@ Partial Public Class SfaturaEkle
             FStokWİn.ShowDialog()
         End If
 
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             If HStokKodu.Text = "" Then
                 MsgBox("Barkodu Tekrar Okutunuz.")
                 HStokKodu.Text = ""

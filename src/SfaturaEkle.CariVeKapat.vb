@@ -6,21 +6,20 @@ Partial Public Class SfaturaEkle
 
     Private Sub BCariKodu_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BCariKodu.KeyDown
 
-        ' Key codes: 114 is F3, 112 is F1, 13 is Enter.
-        If e.KeyValue = 114 Then
+        If e.KeyValue = Keys.F3 Then
 
             FStokFisWin.Show()
 
         End If
 
-        If e.KeyValue = 112 Then
+        If e.KeyValue = Keys.F1 Then
 
             FCariWin.İşlem.Text = "SFATURA"
             FCariWin.ShowDialog()
 
         End If
 
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
 
             Dim baglan As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
             Dim ds As OleDbDataAdapter = New OleDbDataAdapter("select * from CARI where CariKOdu=? ", baglan)
