@@ -34,19 +34,19 @@ Public Class FCariWin
             ' Column 0 is bound to CariKodu. Reordering the grid columns would make this read the
             ' name instead of the code.
             CARİNODEGER = dgcari.Item(0, e.RowIndex).Value
-            Dim cnx1bars As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+            Dim baglanti As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
 
             'DataAdapter1
-            Dim dtr1bars As New System.Data.OleDb.OleDbDataAdapter("select * from CARI where CariKodu=?", cnx1bars)
+            Dim adaptor As New System.Data.OleDb.OleDbDataAdapter("select * from CARI where CariKodu=?", baglanti)
             ' OLE DB binds ? parameters by position and ignores the name. A Nothing cell value is
             ' sent as an empty string.
-            dtr1bars.SelectCommand.Parameters.AddWithValue("@CariKodu", If(CARİNODEGER, ""))
-            cnx1bars.Open()
+            adaptor.SelectCommand.Parameters.AddWithValue("@CariKodu", If(CARİNODEGER, ""))
+            baglanti.Open()
 
-            Dim dtb1bars As New System.Data.DataTable
-            dtr1bars.Fill(dtb1bars)
+            Dim tablo As New System.Data.DataTable
+            adaptor.Fill(tablo)
 
-            cnx1bars.Close()
+            baglanti.Close()
             ' İşlem is hidden and nothing in this form writes it. Only the value SFATURA copies
             ' the customer into SfaturaEkle; any other value just closes.
             If İşlem.Text = "SFATURA" Then
@@ -54,17 +54,17 @@ Public Class FCariWin
                 ' uses select *. Positions 5, 8, 9 and 13 to 15 are skipped, so adding or
                 ' reordering table columns shifts every field. The code must match a row, since
                 ' only Rows(0) is read.
-                SfaturaEkle.BCariKodu.Text = dtb1bars.Rows(0).ItemArray(0).ToString
-                SfaturaEkle.BÜnvan1.Text = dtb1bars.Rows(0).ItemArray(1).ToString
-                SfaturaEkle.Bünvan2.Text = dtb1bars.Rows(0).ItemArray(2).ToString
-                SfaturaEkle.BAdres1.Text = dtb1bars.Rows(0).ItemArray(3).ToString
-                SfaturaEkle.BAdres2.Text = dtb1bars.Rows(0).ItemArray(4).ToString
-                SfaturaEkle.Bİlçe.Text = dtb1bars.Rows(0).ItemArray(6).ToString
-                SfaturaEkle.Bİl.Text = dtb1bars.Rows(0).ItemArray(7).ToString
-                SfaturaEkle.BVergiDairesi.Text = dtb1bars.Rows(0).ItemArray(10).ToString
-                SfaturaEkle.BVergiNumarası.Text = dtb1bars.Rows(0).ItemArray(11).ToString
-                SfaturaEkle.BUygulanacakFiyat.Text = dtb1bars.Rows(0).ItemArray(12).ToString
-                SfaturaEkle.BVadeGün.Text = dtb1bars.Rows(0).ItemArray(16).ToString
+                SfaturaEkle.BCariKodu.Text = tablo.Rows(0).ItemArray(0).ToString
+                SfaturaEkle.BÜnvan1.Text = tablo.Rows(0).ItemArray(1).ToString
+                SfaturaEkle.Bünvan2.Text = tablo.Rows(0).ItemArray(2).ToString
+                SfaturaEkle.BAdres1.Text = tablo.Rows(0).ItemArray(3).ToString
+                SfaturaEkle.BAdres2.Text = tablo.Rows(0).ItemArray(4).ToString
+                SfaturaEkle.Bİlçe.Text = tablo.Rows(0).ItemArray(6).ToString
+                SfaturaEkle.Bİl.Text = tablo.Rows(0).ItemArray(7).ToString
+                SfaturaEkle.BVergiDairesi.Text = tablo.Rows(0).ItemArray(10).ToString
+                SfaturaEkle.BVergiNumarası.Text = tablo.Rows(0).ItemArray(11).ToString
+                SfaturaEkle.BUygulanacakFiyat.Text = tablo.Rows(0).ItemArray(12).ToString
+                SfaturaEkle.BVadeGün.Text = tablo.Rows(0).ItemArray(16).ToString
                 ' Focus moves to the stock code box so entry can go straight on to the invoice
                 ' lines.
                 SfaturaEkle.HStokKodu.Select()
@@ -309,29 +309,29 @@ Public Class FCariWin
         ' SeçilenEnter holds the code of the last row entered in the grid. It is empty if the grid
         ' never had a current row, and then no customer is found and none is copied.
         CARİNODEGER = SeçilenEnter.Text
-        Dim cnx1bars As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        Dim baglanti As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
 
         'DataAdapter1
-        Dim dtr1bars As New System.Data.OleDb.OleDbDataAdapter("select * from CARI where CariKodu=?", cnx1bars)
-        dtr1bars.SelectCommand.Parameters.AddWithValue("@CariKodu", CARİNODEGER)
-        cnx1bars.Open()
+        Dim adaptor As New System.Data.OleDb.OleDbDataAdapter("select * from CARI where CariKodu=?", baglanti)
+        adaptor.SelectCommand.Parameters.AddWithValue("@CariKodu", CARİNODEGER)
+        baglanti.Open()
 
-        Dim dtb1bars As New System.Data.DataTable
-        dtr1bars.Fill(dtb1bars)
+        Dim tablo As New System.Data.DataTable
+        adaptor.Fill(tablo)
 
-        cnx1bars.Close()
-        If İşlem.Text = "SFATURA" And dtb1bars.Rows.Count > 0 Then
-            SfaturaEkle.BCariKodu.Text = dtb1bars.Rows(0).ItemArray(0).ToString
-            SfaturaEkle.BÜnvan1.Text = dtb1bars.Rows(0).ItemArray(1).ToString
-            SfaturaEkle.Bünvan2.Text = dtb1bars.Rows(0).ItemArray(2).ToString
-            SfaturaEkle.BAdres1.Text = dtb1bars.Rows(0).ItemArray(3).ToString
-            SfaturaEkle.BAdres2.Text = dtb1bars.Rows(0).ItemArray(4).ToString
-            SfaturaEkle.Bİlçe.Text = dtb1bars.Rows(0).ItemArray(6).ToString
-            SfaturaEkle.Bİl.Text = dtb1bars.Rows(0).ItemArray(7).ToString
-            SfaturaEkle.BVergiDairesi.Text = dtb1bars.Rows(0).ItemArray(10).ToString
-            SfaturaEkle.BVergiNumarası.Text = dtb1bars.Rows(0).ItemArray(11).ToString
-            SfaturaEkle.BUygulanacakFiyat.Text = dtb1bars.Rows(0).ItemArray(12).ToString
-            SfaturaEkle.BVadeGün.Text = dtb1bars.Rows(0).ItemArray(16).ToString
+        baglanti.Close()
+        If İşlem.Text = "SFATURA" And tablo.Rows.Count > 0 Then
+            SfaturaEkle.BCariKodu.Text = tablo.Rows(0).ItemArray(0).ToString
+            SfaturaEkle.BÜnvan1.Text = tablo.Rows(0).ItemArray(1).ToString
+            SfaturaEkle.Bünvan2.Text = tablo.Rows(0).ItemArray(2).ToString
+            SfaturaEkle.BAdres1.Text = tablo.Rows(0).ItemArray(3).ToString
+            SfaturaEkle.BAdres2.Text = tablo.Rows(0).ItemArray(4).ToString
+            SfaturaEkle.Bİlçe.Text = tablo.Rows(0).ItemArray(6).ToString
+            SfaturaEkle.Bİl.Text = tablo.Rows(0).ItemArray(7).ToString
+            SfaturaEkle.BVergiDairesi.Text = tablo.Rows(0).ItemArray(10).ToString
+            SfaturaEkle.BVergiNumarası.Text = tablo.Rows(0).ItemArray(11).ToString
+            SfaturaEkle.BUygulanacakFiyat.Text = tablo.Rows(0).ItemArray(12).ToString
+            SfaturaEkle.BVadeGün.Text = tablo.Rows(0).ItemArray(16).ToString
             SfaturaEkle.HStokKodu.Select()
             SfaturaEkle.HStokKodu.SelectAll()
         End If

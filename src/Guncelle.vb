@@ -69,7 +69,7 @@ Public Class Guncelle
                 ' complete when it is opened.
                 Shell(sonuc, AppWinStyle.NormalFocus, True)
                 MsgBox(" Stoklar Datasofttan Okundu.", MsgBoxStyle.Information, "Datasoft'a Aktar")
-                Dim asd As String
+                Dim satır As String
 
                 Dim oread As System.IO.StreamReader
                 ' Code page 857 is the Turkish DOS code page. Another encoding would garble
@@ -80,7 +80,7 @@ Public Class Guncelle
                 Try
                     ' At most 9999 lines are read; any lines after that are not imported.
                     For satırsayısı = 1 To 9999
-                        asd = oread.ReadLine()
+                        satır = oread.ReadLine()
 
 
                         Dim stokkodu As String
@@ -157,143 +157,143 @@ Public Class Guncelle
                         ' 16–19, grupadı 20–49, stokismi 50–99, birim 100–101, kdvorani from 134,
                         ' mevcut from 171, fiyat1 from 213, barkodu from 481. Mid past the end of the
                         ' line returns "", so a short line gives empty fields instead of an error.
-                        stokkodu = Mid(asd, idx, 15)
+                        stokkodu = Mid(satır, idx, 15)
                         idx = idx + 15
-                        grupkodu = Mid(asd, idx, 4)
+                        grupkodu = Mid(satır, idx, 4)
                         idx = idx + 4
-                        grupadı = Mid(asd, idx, 30)
+                        grupadı = Mid(satır, idx, 30)
                         idx = idx + 30
-                        stokismi = Mid(asd, idx, 50)
+                        stokismi = Mid(satır, idx, 50)
                         idx = idx + 50
-                        birim = Mid(asd, idx, 2)
+                        birim = Mid(satır, idx, 2)
                         idx = idx + 2
                         ' The alanN slices are not stored, but their widths still set the offset of
                         ' every later field. Changing one width moves all the fields after it.
-                        alan6 = Mid(asd, idx, 2)
+                        alan6 = Mid(satır, idx, 2)
                         idx = idx + 2
-                        alan7 = Mid(asd, idx, 2)
+                        alan7 = Mid(satır, idx, 2)
                         idx = idx + 2
-                        alan8 = Mid(asd, idx, 13)
+                        alan8 = Mid(satır, idx, 13)
                         idx = idx + 13
-                        alan9 = Mid(asd, idx, 13)
+                        alan9 = Mid(satır, idx, 13)
                         idx = idx + 13
-                        alan10 = Mid(asd, idx, 1)
+                        alan10 = Mid(satır, idx, 1)
                         idx = idx + 1
-                        alan11 = Mid(asd, idx, 1)
+                        alan11 = Mid(satır, idx, 1)
                         idx = idx + 1
-                        kdvorani = Mid(asd, idx, 4)
+                        kdvorani = Mid(satır, idx, 4)
                         idx = idx + 4
-                        kdvtipi = Mid(asd, idx, 1)
+                        kdvtipi = Mid(satır, idx, 1)
                         idx = idx + 1
-                        alan14 = Mid(asd, idx, 6)
+                        alan14 = Mid(satır, idx, 6)
                         idx = idx + 6
-                        alan15 = Mid(asd, idx, 6)
+                        alan15 = Mid(satır, idx, 6)
                         idx = idx + 6
-                        alan16 = Mid(asd, idx, 6)
+                        alan16 = Mid(satır, idx, 6)
                         idx = idx + 6
-                        alan17 = Mid(asd, idx, 14)
+                        alan17 = Mid(satır, idx, 14)
                         idx = idx + 14
-                        mevcut = Mid(asd, idx, 14)
+                        mevcut = Mid(satır, idx, 14)
                         idx = idx + 14
-                        alan19 = Mid(asd, idx, 14)
+                        alan19 = Mid(satır, idx, 14)
                         idx = idx + 14
-                        alan20 = Mid(asd, idx, 14)
+                        alan20 = Mid(satır, idx, 14)
                         idx = idx + 14
-                        fiyat1 = Mid(asd, idx, 19)
+                        fiyat1 = Mid(satır, idx, 19)
                         idx = idx + 19
-                        alan22 = Mid(asd, idx, 3)
+                        alan22 = Mid(satır, idx, 3)
                         idx = idx + 3
-                        fiyat2 = Mid(asd, idx, 19)
+                        fiyat2 = Mid(satır, idx, 19)
                         idx = idx + 19
-                        alan24 = Mid(asd, idx, 3)
+                        alan24 = Mid(satır, idx, 3)
                         idx = idx + 3
-                        fiyat3 = Mid(asd, idx, 19)
+                        fiyat3 = Mid(satır, idx, 19)
                         idx = idx + 19
-                        alan26 = Mid(asd, idx, 3)
+                        alan26 = Mid(satır, idx, 3)
                         idx = idx + 3
-                        fiyat4 = Mid(asd, idx, 19)
+                        fiyat4 = Mid(satır, idx, 19)
                         idx = idx + 19
-                        alan28 = Mid(asd, idx, 3)
+                        alan28 = Mid(satır, idx, 3)
                         idx = idx + 3
-                        fiyat5 = Mid(asd, idx, 19)
+                        fiyat5 = Mid(satır, idx, 19)
                         idx = idx + 19
-                        alan30 = Mid(asd, idx, 3)
+                        alan30 = Mid(satır, idx, 3)
                         idx = idx + 3
-                        alan31 = Mid(asd, idx, 19)
+                        alan31 = Mid(satır, idx, 19)
                         idx = idx + 19
-                        alan32 = Mid(asd, idx, 3)
+                        alan32 = Mid(satır, idx, 3)
                         idx = idx + 3
-                        alan33 = Mid(asd, idx, 19)
+                        alan33 = Mid(satır, idx, 19)
                         idx = idx + 19
-                        alan34 = Mid(asd, idx, 19)
+                        alan34 = Mid(satır, idx, 19)
                         idx = idx + 19
-                        alan35 = Mid(asd, idx, 4)
+                        alan35 = Mid(satır, idx, 4)
                         idx = idx + 4
-                        alan36 = Mid(asd, idx, 19)
+                        alan36 = Mid(satır, idx, 19)
                         idx = idx + 19
-                        alan37 = Mid(asd, idx, 4)
+                        alan37 = Mid(satır, idx, 4)
                         idx = idx + 4
-                        alan38 = Mid(asd, idx, 19)
+                        alan38 = Mid(satır, idx, 19)
                         idx = idx + 19
-                        alan39 = Mid(asd, idx, 4)
+                        alan39 = Mid(satır, idx, 4)
                         idx = idx + 4
-                        alan40 = Mid(asd, idx, 4)
+                        alan40 = Mid(satır, idx, 4)
                         idx = idx + 4
-                        alan41 = Mid(asd, idx, 4)
+                        alan41 = Mid(satır, idx, 4)
                         idx = idx + 4
-                        alan42 = Mid(asd, idx, 4)
+                        alan42 = Mid(satır, idx, 4)
                         idx = idx + 4
-                        alan43 = Mid(asd, idx, 4)
+                        alan43 = Mid(satır, idx, 4)
                         idx = idx + 4
-                        alan44 = Mid(asd, idx, 4)
+                        alan44 = Mid(satır, idx, 4)
                         idx = idx + 4
-                        alan45 = Mid(asd, idx, 14)
+                        alan45 = Mid(satır, idx, 14)
                         idx = idx + 14
-                        alan46 = Mid(asd, idx, 14)
+                        alan46 = Mid(satır, idx, 14)
                         idx = idx + 14
-                        barkodu = Mid(asd, idx, 30)
+                        barkodu = Mid(satır, idx, 30)
                         idx = idx + 30
-                        alan48 = Mid(asd, idx, 1)
+                        alan48 = Mid(satır, idx, 1)
                         idx = idx + 1
-                        alan49 = Mid(asd, idx, 30)
+                        alan49 = Mid(satır, idx, 30)
                         idx = idx + 30
-                        alan50 = Mid(asd, idx, 1)
+                        alan50 = Mid(satır, idx, 1)
                         idx = idx + 1
-                        alan51 = Mid(asd, idx, 30)
+                        alan51 = Mid(satır, idx, 30)
                         idx = idx + 30
-                        alan52 = Mid(asd, idx, 1)
+                        alan52 = Mid(satır, idx, 1)
                         idx = idx + 1
-                        alan53 = Mid(asd, idx, 1)
+                        alan53 = Mid(satır, idx, 1)
                         idx = idx + 1
-                        alan54 = Mid(asd, idx, 4)
+                        alan54 = Mid(satır, idx, 4)
                         idx = idx + 4
-                        alan55 = Mid(asd, idx, 1)
+                        alan55 = Mid(satır, idx, 1)
                         idx = idx + 1
-                        alan56 = Mid(asd, idx, 3)
+                        alan56 = Mid(satır, idx, 3)
                         idx = idx + 3
-                        alan57 = Mid(asd, idx, 3)
+                        alan57 = Mid(satır, idx, 3)
                         idx = idx + 3
-                        alan58 = Mid(asd, idx, 3)
+                        alan58 = Mid(satır, idx, 3)
                         idx = idx + 3
-                        alan59 = Mid(asd, idx, 3)
+                        alan59 = Mid(satır, idx, 3)
                         idx = idx + 3
-                        alan60 = Mid(asd, idx, 8)
+                        alan60 = Mid(satır, idx, 8)
                         idx = idx + 8
-                        alan61 = Mid(asd, idx, 20)
+                        alan61 = Mid(satır, idx, 20)
                         idx = idx + 20
-                        alan62 = Mid(asd, idx, 20)
+                        alan62 = Mid(satır, idx, 20)
                         idx = idx + 20
-                        alan63 = Mid(asd, idx, 20)
+                        alan63 = Mid(satır, idx, 20)
                         idx = idx + 20
-                        alan64 = Mid(asd, idx, 20)
+                        alan64 = Mid(satır, idx, 20)
                         idx = idx + 20
-                        alan65 = Mid(asd, idx, 20)
+                        alan65 = Mid(satır, idx, 20)
                         idx = idx + 20
-                        alan66 = Mid(asd, idx, 20)
+                        alan66 = Mid(satır, idx, 20)
                         idx = idx + 20
-                        alan67 = Mid(asd, idx, 50)
+                        alan67 = Mid(satır, idx, 50)
                         idx = idx + 50
-                        alan68 = Mid(asd, idx, 600)
+                        alan68 = Mid(satır, idx, 600)
 
                         stokkodu = Trim(stokkodu)
                         grupkodu = Trim(grupkodu)
@@ -430,14 +430,14 @@ Public Class Guncelle
                 ' Shell waits for the tool to finish writing the CRD file.
                 Shell(sonuc, AppWinStyle.NormalFocus, True)
                 MsgBox(" Cariler Datasofttan Okundu.", MsgBoxStyle.Information, "Datasoft'a Aktar")
-                Dim asd As String
+                Dim satır As String
                 Dim oread As System.IO.StreamReader
                 oread = My.Computer.FileSystem.OpenTextFileReader(path3 & "\CRD" & path & altdepo & ".TXT", System.Text.Encoding.GetEncoding("ibm857"))
                 Dim satırsayısı As Integer = 0
                 ' However the import ends, the reader is closed and the file is free again.
                 Try
                     For satırsayısı = 1 To 9999
-                        asd = oread.ReadLine()
+                        satır = oread.ReadLine()
 
 
                         Dim cari_kod As String
@@ -488,7 +488,7 @@ Public Class Guncelle
                         Dim alan46 As String
                         Dim alan47 As String
                         Dim alan48 As String
-                        Dim lastsave As String
+                        Dim isim As String
                         Dim idx As Integer = 1
 
 
@@ -497,101 +497,101 @@ Public Class Guncelle
                         ' ilcesi from 383, ili from 413, vergidairesi from 603, vergino from 639,
                         ' uygulacak_fyt at 793. The unstored alanN widths still count toward these
                         ' offsets.
-                        cari_kod = Mid(asd, idx, 15)
+                        cari_kod = Mid(satır, idx, 15)
                         idx = idx + 15
-                        cari_altkod = Mid(asd, idx, 4)
+                        cari_altkod = Mid(satır, idx, 4)
                         idx = idx + 4
-                        ismi = Mid(asd, idx, 30)
+                        ismi = Mid(satır, idx, 30)
                         idx = idx + 30
-                        unvan1 = Mid(asd, idx, 30)
+                        unvan1 = Mid(satır, idx, 30)
                         idx = idx + 30
-                        unvan2 = Mid(asd, idx, 30)
+                        unvan2 = Mid(satır, idx, 30)
                         idx = idx + 30
-                        unvan3 = Mid(asd, idx, 30)
+                        unvan3 = Mid(satır, idx, 30)
                         idx = idx + 30
-                        unvan4 = Mid(asd, idx, 30)
+                        unvan4 = Mid(satır, idx, 30)
                         idx = idx + 30
-                        alan8 = Mid(asd, idx, 10)
+                        alan8 = Mid(satır, idx, 10)
                         idx = idx + 10
-                        adres1 = Mid(asd, idx, 30)
+                        adres1 = Mid(satır, idx, 30)
                         idx = idx + 30
-                        adres2 = Mid(asd, idx, 30)
+                        adres2 = Mid(satır, idx, 30)
                         idx = idx + 30
-                        alan11 = Mid(asd, idx, 30)
+                        alan11 = Mid(satır, idx, 30)
                         idx = idx + 30
-                        alan12 = Mid(asd, idx, 30)
+                        alan12 = Mid(satır, idx, 30)
                         idx = idx + 30
-                        alan13 = Mid(asd, idx, 20)
+                        alan13 = Mid(satır, idx, 20)
                         idx = idx + 20
-                        alan14 = Mid(asd, idx, 10)
+                        alan14 = Mid(satır, idx, 10)
                         idx = idx + 10
-                        alan15 = Mid(asd, idx, 10)
+                        alan15 = Mid(satır, idx, 10)
                         idx = idx + 10
-                        alan16 = Mid(asd, idx, 5)
+                        alan16 = Mid(satır, idx, 5)
                         idx = idx + 5
-                        alan17 = Mid(asd, idx, 8)
+                        alan17 = Mid(satır, idx, 8)
                         idx = idx + 8
-                        alan18 = Mid(asd, idx, 20)
+                        alan18 = Mid(satır, idx, 20)
                         idx = idx + 20
-                        alan19 = Mid(asd, idx, 10)
+                        alan19 = Mid(satır, idx, 10)
                         idx = idx + 10
-                        ilcesi = Mid(asd, idx, 20)
+                        ilcesi = Mid(satır, idx, 20)
                         idx = idx + 20
-                        alan21 = Mid(asd, idx, 10)
+                        alan21 = Mid(satır, idx, 10)
                         idx = idx + 10
-                        ili = Mid(asd, idx, 20)
+                        ili = Mid(satır, idx, 20)
                         idx = idx + 20
-                        alan23 = Mid(asd, idx, 10)
+                        alan23 = Mid(satır, idx, 10)
                         idx = idx + 10
-                        alan24 = Mid(asd, idx, 20)
+                        alan24 = Mid(satır, idx, 20)
                         idx = idx + 20
-                        alan25 = Mid(asd, idx, 10)
+                        alan25 = Mid(satır, idx, 10)
                         idx = idx + 10
-                        alan26 = Mid(asd, idx, 10)
+                        alan26 = Mid(satır, idx, 10)
                         idx = idx + 10
-                        alan27 = Mid(asd, idx, 10)
+                        alan27 = Mid(satır, idx, 10)
                         idx = idx + 10
-                        alan28 = Mid(asd, idx, 10)
+                        alan28 = Mid(satır, idx, 10)
                         idx = idx + 10
-                        alan29 = Mid(asd, idx, 50)
+                        alan29 = Mid(satır, idx, 50)
                         idx = idx + 50
-                        alan30 = Mid(asd, idx, 50)
+                        alan30 = Mid(satır, idx, 50)
                         idx = idx + 50
-                        vergidairesi = Mid(asd, idx, 30)
+                        vergidairesi = Mid(satır, idx, 30)
                         idx = idx + 30
-                        alan32 = Mid(asd, idx, 6)
+                        alan32 = Mid(satır, idx, 6)
                         idx = idx + 6
-                        vergino = Mid(asd, idx, 10)
+                        vergino = Mid(satır, idx, 10)
                         idx = idx + 10
-                        alan34 = Mid(asd, idx, 16)
+                        alan34 = Mid(satır, idx, 16)
                         idx = idx + 16
-                        alan35 = Mid(asd, idx, 1)
+                        alan35 = Mid(satır, idx, 1)
                         idx = idx + 1
-                        alan36 = Mid(asd, idx, 1)
+                        alan36 = Mid(satır, idx, 1)
                         idx = idx + 1
-                        alan37 = Mid(asd, idx, 50)
+                        alan37 = Mid(satır, idx, 50)
                         idx = idx + 50
-                        alan38 = Mid(asd, idx, 19)
+                        alan38 = Mid(satır, idx, 19)
                         idx = idx + 19
-                        alan39 = Mid(asd, idx, 19)
+                        alan39 = Mid(satır, idx, 19)
                         idx = idx + 19
-                        alan40 = Mid(asd, idx, 19)
+                        alan40 = Mid(satır, idx, 19)
                         idx = idx + 19
-                        alan41 = Mid(asd, idx, 19)
+                        alan41 = Mid(satır, idx, 19)
                         idx = idx + 19
-                        uygulacak_fyt = Mid(asd, idx, 1)
+                        uygulacak_fyt = Mid(satır, idx, 1)
                         idx = idx + 1
-                        alan43 = Mid(asd, idx, 6)
+                        alan43 = Mid(satır, idx, 6)
                         idx = idx + 6
-                        alan44 = Mid(asd, idx, 3)
+                        alan44 = Mid(satır, idx, 3)
                         idx = idx + 3
-                        alan45 = Mid(asd, idx, 8)
+                        alan45 = Mid(satır, idx, 8)
                         idx = idx + 8
-                        alan46 = Mid(asd, idx, 20)
+                        alan46 = Mid(satır, idx, 20)
                         idx = idx + 20
-                        alan47 = Mid(asd, idx, 15)
+                        alan47 = Mid(satır, idx, 15)
                         idx = idx + 15
-                        alan48 = Mid(asd, idx, 11)
+                        alan48 = Mid(satır, idx, 11)
                         idx = idx + 11
 
                         cari_kod = Trim(cari_kod)
@@ -611,8 +611,8 @@ Public Class Guncelle
                         ' single spaces, then cuts it to 30 characters. Blank parts still leave their
                         ' spaces. Example: unvan1 "ALFA" with the rest blank gives "ALFA" followed by
                         ' three spaces.
-                        lastsave = unvan1 & " " & unvan2 & " " & unvan4 & " " & unvan3
-                        lastsave = Mid(lastsave, 1, 30)
+                        isim = unvan1 & " " & unvan2 & " " & unvan4 & " " & unvan3
+                        isim = Mid(isim, 1, 30)
                         ' End of file, or a line with a blank code, ends the import here. The reader
                         ' is closed and the remaining lines are not read.
                         If cari_kod = "" Then
@@ -627,7 +627,7 @@ Public Class Guncelle
                         ' the order of this column list.
                         komut.CommandText = "INSERT INTO CARI ( CariKodu, İsim1, Adres1, Adres2, İlçe, İl, VergiDairesi, VergiNumarası,UygulanacakFiyat ) VALUES (?,?,?,?,?,?,?,?,?)"
                         komut.Parameters.AddWithValue("@CariKodu", cari_kod)
-                        komut.Parameters.AddWithValue("@Isim1", lastsave)
+                        komut.Parameters.AddWithValue("@Isim1", isim)
                         komut.Parameters.AddWithValue("@Adres1", adres1)
                         komut.Parameters.AddWithValue("@Adres2", adres2)
                         komut.Parameters.AddWithValue("@Ilce", ilcesi)
@@ -690,7 +690,7 @@ Public Class Guncelle
             ' Shell waits for the tool to finish writing the BNO file.
             Shell(sonuc, AppWinStyle.NormalFocus, True)
             MsgBox(" Belge Nolar Datasofttan Okundu.", MsgBoxStyle.Information, "Datasoft'a Aktar")
-            Dim asd As String
+            Dim satır As String
             Dim oread As System.IO.StreamReader
             oread = My.Computer.FileSystem.OpenTextFileReader(path3 & "\BNO" & path & altdepo & ".TXT", System.Text.Encoding.GetEncoding("ibm857"))
 
@@ -698,7 +698,7 @@ Public Class Guncelle
             Dim siparis As String
             Dim fatura As String
 
-            asd = oread.ReadLine()
+            satır = oread.ReadLine()
             oread.Close()
             Dim karsi1 As String
             Dim karsi2 As String
@@ -709,8 +709,8 @@ Public Class Guncelle
             karsi2 = 16
 
 
-            siparis = Mid(asd, 1, karsi1)
-            fatura = Mid(asd, 17, karsi2)
+            siparis = Mid(satır, 1, karsi1)
+            fatura = Mid(satır, 17, karsi2)
             siparis = Trim(siparis)
             fatura = Trim(fatura)
             MsgBox("Sipariş no:" & siparis & " - Fatura no:" & fatura)

@@ -31,11 +31,11 @@ Partial Public Class SfaturaEkle
             Dim Dtb As DataTable = New DataTable()
             ds.Fill(Dtb)
             baglan.Close()
-            Dim HasRowWorksheet As Double
-            HasRowWorksheet = Dtb.Rows.Count
+            Dim kayıtSayısı As Double
+            kayıtSayısı = Dtb.Rows.Count
 
             ' An unknown code clears every customer field and returns focus for a new entry.
-            If HasRowWorksheet = 0 Or HasRowWorksheet = -1 Then
+            If kayıtSayısı = 0 Or kayıtSayısı = -1 Then
                 MsgBox(BCariKodu.Text & " Kodlu cari kart bulunamadı.")
                 BCariKodu.Text = ""
                 BÜnvan1.Text = ""
