@@ -3,7 +3,7 @@ Public Class FStokWİn
 
 
     Private Sub FStokWin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim baglanti As OleDbConnection = New OleDbConnection("Provider=" + "Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        Dim baglanti As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         ' The RIGHT JOIN keeps products that have no FIS_STOK movement, so every STOK row is
         ' listed. Their Kalan sums no rows and comes back Null. The grid columns bind by
         ' DataPropertyName, so the Kalan alias and the column names here must match the designer
@@ -29,15 +29,15 @@ New OleDbDataAdapter("SELECT STOK.StokKodu, STOK.Stokİsmi, STOK.Birim, STOK.KDV
 
     Private Sub dgstok_CellDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgstok.CellDoubleClick
         If e.RowIndex < 0 Then Exit Sub
-        Dim msdsdskod As String
+        Dim seçilenKod As String
 
         ' Column 0 is StokKodu, the first column in the designer's column order. The full record
         ' is reloaded below because the grid may hold only the four columns of a filtered query.
-        msdsdskod = dgstok.Item(0, e.RowIndex).Value
-        Dim baglanti As OleDbConnection = New OleDbConnection("Provider=" + "Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        seçilenKod = dgstok.Item(0, e.RowIndex).Value
+        Dim baglanti As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         Dim adapter As OleDbDataAdapter = New OleDbDataAdapter("select * from Stok where stokkodu=?", baglanti)
         ' A Nothing code is sent as an empty string, which matches no row.
-        adapter.SelectCommand.Parameters.AddWithValue("?", If(msdsdskod, ""))
+        adapter.SelectCommand.Parameters.AddWithValue("?", If(seçilenKod, ""))
         baglanti.Open()
         Dim dt As New DataTable
         adapter.Fill(dt)
@@ -133,7 +133,7 @@ New OleDbDataAdapter("SELECT STOK.StokKodu, STOK.Stokİsmi, STOK.Birim, STOK.KDV
     Private Sub BulText_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BulText.TextChanged
         If KodAra.Checked = True Then
             Dim baglanti As OleDbConnection
-            baglanti = New OleDbConnection("Provider=" + "Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+            baglanti = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
 
 
             ' Only four columns come back here. After filtering, the hidden Kalan and Fiyat1
@@ -148,7 +148,7 @@ New OleDbDataAdapter("SELECT STOK.StokKodu, STOK.Stokİsmi, STOK.Birim, STOK.KDV
             baglanti.Close()
         Else
             Dim baglanti As OleDbConnection
-            baglanti = New OleDbConnection("Provider=" + "Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+            baglanti = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
 
 
             Dim adapter As OleDbDataAdapter = New OleDbDataAdapter("select StokKodu, Stokİsmi, Birim, KDVOranı from STOK WHERE stokismi like ?", baglanti)
@@ -175,7 +175,7 @@ New OleDbDataAdapter("SELECT STOK.StokKodu, STOK.Stokİsmi, STOK.Birim, STOK.KDV
     End Sub
 
     Private Sub Ekle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ekle.Click
-        Dim baglanti As OleDbConnection = New OleDbConnection("Provider=" + "Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        Dim baglanti As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         Dim adapter As OleDbDataAdapter = New OleDbDataAdapter("select max (stokkodu) from STOK ", baglanti)
         Dim adapter2 As OleDbDataAdapter = New OleDbDataAdapter("select * from STOK ", baglanti)
         baglanti.Open()

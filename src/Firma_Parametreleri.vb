@@ -19,10 +19,10 @@ Partial Public Class Firma_Parametreleri
             Exit Sub
         End If
         ' The relative Data Source is resolved against the current working directory.
-        Dim strconn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        Dim baglanti As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         Dim comm As New OleDb.OleDbCommand
-        strconn.Open()
-        comm.Connection = strconn
+        baglanti.Open()
+        comm.Connection = baglanti
         ' Menü
         Dim x1, x2, x3, x4 As String
         ' Each section flag is stored as the text "Evet" or "Hayır"; starting from "Hayır" means
@@ -71,15 +71,15 @@ Partial Public Class Firma_Parametreleri
         comm.Parameters.AddWithValue("@VergiNo", VergiNo.Text)
         comm.Parameters.AddWithValue("@Telefon", Telefon.Text)
         comm.Parameters.AddWithValue("@Fax", Fax.Text)
-        comm.Parameters.AddWithValue("@C11", x1.ToString)
-        comm.Parameters.AddWithValue("@C21", x2.ToString)
-        comm.Parameters.AddWithValue("@C31", x3.ToString)
-        comm.Parameters.AddWithValue("@C41", x4.ToString)
+        comm.Parameters.AddWithValue("@C11", x1)
+        comm.Parameters.AddWithValue("@C21", x2)
+        comm.Parameters.AddWithValue("@C31", x3)
+        comm.Parameters.AddWithValue("@C41", x4)
         comm.Parameters.AddWithValue("@Login", Login.Text)
         Try
             comm.ExecuteNonQuery()
         Finally
-            strconn.Close()
+            baglanti.Close()
         End Try
         MsgBox("Değiştirme işlemi yapıldı.")
     End Sub

@@ -141,9 +141,8 @@ Public Class SFaturaListe
         If e.Button <> Windows.Forms.MouseButtons.Left Then
             Exit Sub
         Else
-            ' An index of -1 means a header was clicked. The string "-1" is converted to a number
-            ' for the comparison.
-            If e.ColumnIndex = "-1" Or e.RowIndex = "-1" Then
+            ' An index of -1 means a header was clicked.
+            If e.ColumnIndex = -1 Or e.RowIndex = -1 Then
                 Exit Sub
             End If
             dgsfaturalist.Rows(e.RowIndex).Selected = True
@@ -254,7 +253,7 @@ Public Class SFaturaListe
 
 
         Dim kl As String = "Tahoma"
-        Dim ks As Integer = "10"
+        Dim ks As Integer = 10
         Dim s As Integer
         Dim v As Integer
 
@@ -340,15 +339,11 @@ Public Class SFaturaListe
             ' 4 BToplam, 5 BKdv, 6 BYekün.
             Dim u As Date = sh.Rows.Item(h - 1).ItemArray(1).ToString
             Dim r As Double = sh.Rows.Item(h - 1).ItemArray(4).ToString
-            Dim f As Double = CDbl(r)
-
-            Dim t As String = f.ToString("N2")
+            Dim t As String = r.ToString("N2")
             Dim o As Double = sh.Rows.Item(h - 1).ItemArray(5).ToString
-            Dim s0 As Double = CDbl(o)
-            Dim p As String = s0.ToString("N2")
+            Dim p As String = o.ToString("N2")
             Dim q As Double = sh.Rows.Item(h - 1).ItemArray(6).ToString
-            Dim r0 As Double = CDbl(q)
-            Dim s1 As String = r0.ToString("N2")
+            Dim s1 As String = q.ToString("N2")
 
 
             ' Each row is drawn 20 units below the previous one, starting at y=150. With three
@@ -381,14 +376,11 @@ Public Class SFaturaListe
         e.Graphics.DrawString("-----------", New Font(kl, ks, FontStyle.Regular), New SolidBrush(Color.Black), 680, 150 + s, x)
         e.Graphics.DrawString("-----------", New Font(kl, ks, FontStyle.Regular), New SolidBrush(Color.Black), 780, 150 + s, x)
 
-        Dim ss As Double = CDbl(c)
-        Dim z As String = ss.ToString("N2")
+        Dim z As String = c.ToString("N2")
         e.Graphics.DrawString(z, New Font(kl, ks, FontStyle.Regular), New SolidBrush(Color.Black), 580, 170 + s, x)
-        Dim ss1 As Double = CDbl(d)
-        Dim z1 As String = ss1.ToString("N2")
+        Dim z1 As String = d.ToString("N2")
         e.Graphics.DrawString(z1, New Font(kl, ks, FontStyle.Regular), New SolidBrush(Color.Black), 680, 170 + s, x)
-        Dim ss2 As Double = CDbl(cc)
-        Dim z2 As String = ss2.ToString("N2")
+        Dim z2 As String = cc.ToString("N2")
         e.Graphics.DrawString(z2, New Font(kl, ks, FontStyle.Regular), New SolidBrush(Color.Black), 780, 170 + s, x)
     End Sub
 

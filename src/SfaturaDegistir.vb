@@ -56,8 +56,8 @@ Partial Public Class SfaturaDegistir
             conn.Close()
             ' Year and time come from the clock at opening, not from the saved invoice.
             BYıl.Text = Today.Year
-            Dim Saatsi As Integer = Now.Hour.ToString
-            Dim Dakikasi As Integer = Now.Minute.ToString
+            Dim Saatsi As Integer = Now.Hour
+            Dim Dakikasi As Integer = Now.Minute
             ' Pads to two digits, so 9 hours and 5 minutes become "09:05".
             Dim Saatsidedi As String = Format(Saatsi, "00")
             Dim Dakikasidedi As String = Format(Dakikasi, "00")
@@ -261,19 +261,19 @@ Partial Public Class SfaturaDegistir
         Dim b(3) As Integer
         Dim birler() As Object = {"", "Bir", "İki", "Üç", "Dört", "Beş", "Altı", "Yedi", "Sekiz", "Dokuz"}
         Dim onlar() As Object = {"", "On", "Yirmi", "Otuz", "Kırk", "Elli", "Altmış", "Yetmiş", "Seksen", "Doksan"}
-        Dim birinciborder() As Object = {"Katrilyon", "Trilyon", "Milyar", "Milyon", "Bin", ""}
-        Dim ss As Object = 18
+        Dim Megatlar() As Object = {"Katrilyon", "Trilyon", "Milyar", "Milyon", "Bin", ""}
+        Dim dizL As Object = 18
         Dim metin As String = ""
         Dim uzunluk As Integer = Len(sayi)
         ' The number is padded to 18 digits and read as six groups of three, from Katrilyon down
         ' to units. Digits past the eighteenth are never read.
-        sayi = sayi.PadLeft(ss, "0"c)
-        For i As Integer = 0 To (ss / 3) - 1
+        sayi = sayi.PadLeft(dizL, "0"c)
+        For i As Integer = 0 To (dizL / 3) - 1
             b(1) = CInt(Mid(sayi, (i * 3) + 1, 1)) : b(2) = CInt(Mid(sayi, (i * 3) + 2, 1)) : b(3) = CInt(Mid(sayi, (i * 3) + 3, 1))
             ' A hundreds digit of 1 gives "Yüz", not "BirYüz".
             If b(1) = 0 Then deger = "" Else If b(1) = 1 Then deger = "Yüz" Else deger = birler(b(1)) + "Yüz"
             deger = deger + onlar(b(2)) + birler(b(3))
-            If Not deger = "" Then deger = deger + birinciborder(i)
+            If Not deger = "" Then deger = deger + Megatlar(i)
             ' One thousand is "Bin", not "BirBin". For "1250" the result is "BinİkiYüzElli".
             If i > 1 And deger = "BirBin" Then deger = "Bin"
             If Not deger = "" Then metin &= deger & ""

@@ -88,7 +88,6 @@ Partial Public Class SfaturaEkle
         BGün.Text = Today.Day
         BAy.Text = Today.Month
         BYıl.Text = Today.Year
-        BYıl.Text = Today.Year
 
         Dim değiskenBay As Integer
         Dim değiskenGün As Integer
@@ -98,9 +97,9 @@ Partial Public Class SfaturaEkle
         BGün.Text = Format(değiskenGün, "00")
         değiskenBay = BAy.Text
         BAy.Text = Format(değiskenBay, "00")
-        ' The hour goes to text and back to Integer only so Format can pad it; 9:05 gives "09:05".
-        Dim Hour As Integer = Now.Hour.ToString
-        Dim Minute As Integer = Now.Minute.ToString
+        ' Format pads the hour and the minute to two digits; 9:05 gives "09:05".
+        Dim Hour As Integer = Now.Hour
+        Dim Minute As Integer = Now.Minute
         Dim HourString As String = Format(Hour, "00")
         Dim MinuteString As String = Format(Minute, "00")
         Dim SaatDakika As String = HourString & ":" & MinuteString
