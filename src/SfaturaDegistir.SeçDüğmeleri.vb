@@ -1,5 +1,4 @@
 Partial Public Class SfaturaDegistir
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Shows a notice only; no stock code is looked up.

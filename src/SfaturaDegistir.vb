@@ -1,6 +1,5 @@
 Imports System.Data.OleDb
 Partial Public Class SfaturaDegistir
-    Inherits System.Windows.Forms.Form
 
 
     Private Sub BBelgeNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -276,7 +275,7 @@ Partial Public Class SfaturaDegistir
             If Not deger = "" Then deger = deger + Megatlar(i)
             ' One thousand is "Bin", not "BirBin". For "1250" the result is "BinİkiYüzElli".
             If i > 1 And deger = "BirBin" Then deger = "Bin"
-            If Not deger = "" Then metin &= deger & ""
+            If Not deger = "" Then metin &= deger
         Next
         ' Empty input or all zeros gives "Sıfır".
         If Trim(metin) = "" Then metin = "Sıfır"

@@ -1,5 +1,4 @@
 Partial Public Class SfaturaEkle
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Builds one fixed-width header record from the form's B* boxes, writes it to FATURA.TXT in

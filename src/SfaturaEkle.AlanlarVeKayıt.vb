@@ -2,7 +2,6 @@ Imports System.IO
 Imports System.Data.OleDb
 
 Partial Public Class SfaturaEkle
-    Inherits System.Windows.Forms.Form
 
     Private Sub BBelgeNo_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles BBelgeNo.KeyDown
 
@@ -62,7 +61,7 @@ Partial Public Class SfaturaEkle
 
     Private Sub HStokKodu_Bul_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HStokKodu_Bul.Click
         If BCariKodu.Text = "" Then
-            MsgBox("Cari kodu seçiniz.", )
+            MsgBox("Cari kodu seçiniz.")
             BCariKodu.SelectAll()
             Exit Sub
         End If

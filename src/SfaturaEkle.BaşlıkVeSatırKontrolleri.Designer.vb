@@ -1,5 +1,4 @@
 Partial Class SfaturaEkle
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents dg1 As System.Windows.Forms.DataGridView
     Friend WithEvents EKLE As System.Windows.Forms.Button

@@ -2,7 +2,6 @@ Imports System.Data
 Imports System.Data.OleDb
 
 Partial Public Class SfaturaEkle
-    Inherits System.Windows.Forms.Form
 
     Private Sub BCariKodu_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BCariKodu.KeyDown
 

@@ -1,6 +1,5 @@
 Imports System.Data.OleDb
 Partial Public Class SfaturaEkle
-    Inherits System.Windows.Forms.Form
 
     Private Sub EKLE_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EKLE.Click
         If BCariKodu.Text = "" Then

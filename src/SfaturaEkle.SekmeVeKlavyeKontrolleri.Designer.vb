@@ -1,5 +1,4 @@
 Partial Class SfaturaEkle
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents BKdv1 As System.Windows.Forms.TextBox
     Friend WithEvents BKdv8 As System.Windows.Forms.TextBox

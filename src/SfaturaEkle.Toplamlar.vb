@@ -1,6 +1,5 @@
 Imports System.Data.OleDb
 Partial Public Class SfaturaEkle
-    Inherits System.Windows.Forms.Form
 
     Private Sub BTipi_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If e.KeyValue = Keys.Enter Then
@@ -158,7 +157,7 @@ Partial Public Class SfaturaEkle
             ' "Bin" rather than "BirBin". Example: 1000 gives "Bin".
             If i > 1 And mg = "BirBin" Then mg = "Bin"
 
-            If mg <> "" Then yaz = yaz + mg + ""
+            If mg <> "" Then yaz = yaz + mg
         Next
 
         ' A value whose groups are all zero produces no words, so zero kuruş is written as
