@@ -38,27 +38,11 @@ Public Class Guncelle
             Else
                 ' Only the first row of DATASOFT_CONNECT is used, with columns 1 to 5; column 0 is
                 ' not read. A row with fewer than six columns throws here.
-                Dim ppath1 As String = dt1.Rows(0).ItemArray(1).ToString
-                Dim pdepo1 As String = dt1.Rows(0).ItemArray(2).ToString
-                Dim ppath3 As String = dt1.Rows(0).ItemArray(3).ToString
-                Dim ppath4 As String = dt1.Rows(0).ItemArray(4).ToString
-                Dim ppath5 As String = dt1.Rows(0).ItemArray(5).ToString
-
-
-                Dim cnfpath As String
-                Dim path As String
-                Dim path3 As String
-                Dim depono As String
-                Dim altdepo As String
-
-                path = ppath1
-
-                depono = pdepo1
-                path3 = ppath3
-                altdepo = ppath4
-
-
-                cnfpath = ppath5
+                Dim path As String = dt1.Rows(0).ItemArray(1).ToString
+                Dim depono As String = dt1.Rows(0).ItemArray(2).ToString
+                Dim path3 As String = dt1.Rows(0).ItemArray(3).ToString
+                Dim altdepo As String = dt1.Rows(0).ItemArray(4).ToString
+                Dim cnfpath As String = dt1.Rows(0).ItemArray(5).ToString
                 Dim sonuc As String
                 ' The command is the tool path under depono, followed by its arguments. The part
                 ' STD & path & altdepo in the arguments is the same name as the file opened below
@@ -405,24 +389,11 @@ Public Class Guncelle
             If ara = 0 Or ara = -1 Then
                 MsgBox(" parametre bulunamadı.")
             Else
-                Dim ppath1 As String = dt1.Rows(0).ItemArray(1).ToString
-                Dim pdepo1 As String = dt1.Rows(0).ItemArray(2).ToString
-                Dim ppath3 As String = dt1.Rows(0).ItemArray(3).ToString
-                Dim ppath4 As String = dt1.Rows(0).ItemArray(4).ToString
-                Dim ppath5 As String = dt1.Rows(0).ItemArray(5).ToString
-                Dim path As String
-                Dim path3 As String
-                Dim depono As String
-                Dim altdepo As String
-                Dim cnfpath As String
-                path = ppath1
-
-                depono = pdepo1
-                path3 = ppath3
-                altdepo = ppath4
-
-
-                cnfpath = ppath5
+                Dim path As String = dt1.Rows(0).ItemArray(1).ToString
+                Dim depono As String = dt1.Rows(0).ItemArray(2).ToString
+                Dim path3 As String = dt1.Rows(0).ItemArray(3).ToString
+                Dim altdepo As String = dt1.Rows(0).ItemArray(4).ToString
+                Dim cnfpath As String = dt1.Rows(0).ItemArray(5).ToString
                 Dim sonuc As String
                 ' CRD & path & altdepo in the arguments must match the file name opened below in
                 ' folder path3.
@@ -665,24 +636,11 @@ Public Class Guncelle
         If ara = 0 Or ara = -1 Then
             MsgBox(" parametre bulunamadı.")
         Else
-            Dim ppath1 As String = dt1.Rows(0).ItemArray(1).ToString
-            Dim pdepo1 As String = dt1.Rows(0).ItemArray(2).ToString
-            Dim ppath3 As String = dt1.Rows(0).ItemArray(3).ToString
-            Dim ppath4 As String = dt1.Rows(0).ItemArray(4).ToString
-            Dim ppath5 As String = dt1.Rows(0).ItemArray(5).ToString
-            Dim path As String
-            Dim path3 As String
-            Dim depono As String
-            Dim altdepo As String
-            Dim cnfpath As String
-            path = ppath1
-
-            depono = pdepo1
-            path3 = ppath3
-            altdepo = ppath4
-
-
-            cnfpath = ppath5
+            Dim path As String = dt1.Rows(0).ItemArray(1).ToString
+            Dim depono As String = dt1.Rows(0).ItemArray(2).ToString
+            Dim path3 As String = dt1.Rows(0).ItemArray(3).ToString
+            Dim altdepo As String = dt1.Rows(0).ItemArray(4).ToString
+            Dim cnfpath As String = dt1.Rows(0).ItemArray(5).ToString
             Dim sonuc As String
             ' The output file name, BNO & path & altdepo & ".TXT", is passed whole here and must
             ' match the name opened below.
@@ -700,11 +658,10 @@ Public Class Guncelle
 
             satır = oread.ReadLine()
             oread.Close()
-            Dim karsi1 As String
-            Dim karsi2 As String
-            ' The widths are held as strings and turned back into numbers by Mid. The order number
-            ' is characters 1–16 and the invoice number is characters 17–32, from the first line
-            ' only. An empty file gives two empty numbers.
+            Dim karsi1 As Integer
+            Dim karsi2 As Integer
+            ' The order number is characters 1–16 and the invoice number is characters 17–32, from
+            ' the first line only. An empty file gives two empty numbers.
             karsi1 = 16
             karsi2 = 16
 
