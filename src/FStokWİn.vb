@@ -68,15 +68,7 @@ New OleDbDataAdapter("SELECT STOK.StokKodu, STOK.Stokİsmi, STOK.Birim, STOK.KDV
 
         End If
         If İşlem.Text = "FIYATGOR" Then
-            FiyatGör.bstokkodu.Text = dt.Rows.Item(0).ItemArray(0).ToString
-            FiyatGör.bstokadı.Text = dt.Rows.Item(0).ItemArray(3).ToString
-            FiyatGör.bbirim.Text = dt.Rows.Item(0).ItemArray(4).ToString
-
-            FiyatGör.BFiyat1.Text = dt.Rows.Item(0).ItemArray(7).ToString
-            FiyatGör.BFiyat2.Text = dt.Rows.Item(0).ItemArray(8).ToString
-            FiyatGör.BFiyat3.Text = dt.Rows.Item(0).ItemArray(9).ToString
-            FiyatGör.BFiyat4.Text = dt.Rows.Item(0).ItemArray(10).ToString
-            FiyatGör.BFiyat5.Text = dt.Rows.Item(0).ItemArray(12).ToString
+            FiyatGör.StokGöster(dt.Rows.Item(0))
 
             Close()
             FiyatGör.Barkodu.Select()

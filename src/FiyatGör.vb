@@ -36,16 +36,21 @@ Public Class FiyatGör
                 Exit Sub
             End If
 
-            bstokkodu.Text = tablom.Rows(0).ItemArray(0).ToString
-            bstokadı.Text = tablom.Rows(0).ItemArray(3).ToString
-            bbirim.Text = tablom.Rows(0).ItemArray(4).ToString
-            BFiyat1.Text = tablom.Rows(0).ItemArray(7).ToString
-            BFiyat2.Text = tablom.Rows(0).ItemArray(8).ToString
-            BFiyat3.Text = tablom.Rows(0).ItemArray(9).ToString
-            BFiyat4.Text = tablom.Rows(0).ItemArray(10).ToString
-            BFiyat5.Text = tablom.Rows(0).ItemArray(12).ToString
+            StokGöster(tablom.Rows(0))
             Barkodu.SelectAll()
         End If
+    End Sub
+
+    ' Shows a STOK row (select *) read by position; FStokWİn hands its pick on here too.
+    Friend Sub StokGöster(ByVal stok As DataRow)
+        bstokkodu.Text = stok.ItemArray(0).ToString
+        bstokadı.Text = stok.ItemArray(3).ToString
+        bbirim.Text = stok.ItemArray(4).ToString
+        BFiyat1.Text = stok.ItemArray(7).ToString
+        BFiyat2.Text = stok.ItemArray(8).ToString
+        BFiyat3.Text = stok.ItemArray(9).ToString
+        BFiyat4.Text = stok.ItemArray(10).ToString
+        BFiyat5.Text = stok.ItemArray(12).ToString
     End Sub
 
     Private Sub KAPAT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KAPAT.Click
